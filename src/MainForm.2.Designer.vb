@@ -1,0 +1,66 @@
+Option Strict Off
+Option Explicit On
+Partial Class MainForm
+Inherits System.Windows.Forms.Form
+	Public WithEvents BtnDialPad7 As System.Windows.Forms.Button
+    Public WithEvents BtnDialPad6 As System.Windows.Forms.Button
+    Public WithEvents BtnDialPad5 As System.Windows.Forms.Button
+    Public WithEvents BtnDialPad4 As System.Windows.Forms.Button
+    Public WithEvents BtnDialPad3 As System.Windows.Forms.Button
+    Public WithEvents BtnDialPad2 As System.Windows.Forms.Button
+    Public WithEvents BtnDialPad1 As System.Windows.Forms.Button
+    Public WithEvents BtnDialPad8 As System.Windows.Forms.Button
+    Public WithEvents BtnHangUp As System.Windows.Forms.Button
+    Public WithEvents BtnDial As System.Windows.Forms.Button
+    Public WithEvents BtnDialPadNo As System.Windows.Forms.Button
+    Public WithEvents ComboIncomingCall As System.Windows.Forms.ComboBox
+    Public WithEvents BtnDialPad0 As System.Windows.Forms.Button
+    Public WithEvents BtnDialPadStar As System.Windows.Forms.Button
+    Public WithEvents BtnDialPad9 As System.Windows.Forms.Button
+    Public WithEvents Frame3 As System.Windows.Forms.GroupBox
+    Public WithEvents BtnClearLog As System.Windows.Forms.Button
+    Public WithEvents ListStatusLog As System.Windows.Forms.ListBox
+    Public WithEvents CheckSpkMute As System.Windows.Forms.CheckBox
+    Public WithEvents CheckMuteMic As System.Windows.Forms.CheckBox
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Public WithEvents Label17 As System.Windows.Forms.Label
+    Public WithEvents Frame8 As System.Windows.Forms.GroupBox
+    Friend WithEvents SliderSpkVol As System.Windows.Forms.TrackBar
+    Public WithEvents LabelSpeakerVol As System.Windows.Forms.Label
+    Public WithEvents LabelMicVol As System.Windows.Forms.Label
+    Public WithEvents Frame2 As System.Windows.Forms.GroupBox
+    Public WithEvents ListIncomingCallIds As System.Windows.Forms.ListBox
+    Public WithEvents ListIncomingCall As System.Windows.Forms.ListBox
+    Public WithEvents BtnReject As System.Windows.Forms.Button
+    Public WithEvents BtnAccept As System.Windows.Forms.Button
+    Public WithEvents Label15 As System.Windows.Forms.Label
+    Public WithEvents EditPhoneNo As System.Windows.Forms.TextBox
+    Public WithEvents Frame1 As System.Windows.Forms.GroupBox
+    Public WithEvents EditTotalLines As System.Windows.Forms.TextBox
+    Public WithEvents CheckEnableSoundDevice As System.Windows.Forms.CheckBox
+    Public WithEvents BtnOnline As System.Windows.Forms.Button
+    Public WithEvents EditOutBoundProxy As System.Windows.Forms.TextBox
+    Public WithEvents EditSIPProxy As System.Windows.Forms.TextBox
+    Public WithEvents EditLoginPwd As System.Windows.Forms.TextBox
+    Public WithEvents EditLoginId As System.Windows.Forms.TextBox
+    Public WithEvents Label5 As System.Windows.Forms.Label
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Public WithEvents BtnSaveToWaveFile As System.Windows.Forms.Button
+    Public WithEvents BtnPlayStop As System.Windows.Forms.Button
+    Public WithEvents BtnPlayPause As System.Windows.Forms.Button
+    Public WithEvents BtnPlayForward As System.Windows.Forms.Button
+    Public WithEvents BtnPlayRewind As System.Windows.Forms.Button
+    Public WithEvents BtnStartPlay As System.Windows.Forms.Button
+    Public WithEvents EditPlayFileName As System.Windows.Forms.TextBox
+    Public WithEvents ComboDial As System.Windows.Forms.ComboBox
+    Public WithEvents BtnSetPlayFile As System.Windows.Forms.Button
+    Public WithEvents CheckPlayListen As System.Windows.Forms.CheckBox
+    Public WithEvents ComboPlayWave As System.Windows.Forms.ComboBox
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Public WithEvents Frame9 As System.Windows.Forms.GroupBox
+End Class

@@ -1,0 +1,57 @@
+Partial Class RecordVoice
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents grp1 As System.Windows.Forms.GroupBox
+    Public WithEvents CheckkStartRecording As System.Windows.Forms.CheckBox
+    Public WithEvents BtnResetRecordingBuffer As System.Windows.Forms.Button
+    Public WithEvents EditSaveFileName As System.Windows.Forms.TextBox
+    Public WithEvents BtnSaveToWaveFile As System.Windows.Forms.Button
+    Public WithEvents Label17 As System.Windows.Forms.Label
+    Public WithEvents grp2 As System.Windows.Forms.GroupBox
+    Public WithEvents CheckkStartRecording2 As System.Windows.Forms.CheckBox
+    Public WithEvents BtnResetRecordingBuffer2 As System.Windows.Forms.Button
+    Public WithEvents EditSaveFileName2 As System.Windows.Forms.TextBox
+    Public WithEvents BtnSaveToWaveFile2 As System.Windows.Forms.Button
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents grp3 As System.Windows.Forms.GroupBox
+    Public WithEvents CheckkStartRecording3 As System.Windows.Forms.CheckBox
+    Public WithEvents BtnResetRecordingBuffer3 As System.Windows.Forms.Button
+    Public WithEvents EditSaveFileName3 As System.Windows.Forms.TextBox
+    Public WithEvents BtnSaveToWaveFile3 As System.Windows.Forms.Button
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents grp4 As System.Windows.Forms.GroupBox
+    Public WithEvents CheckkStartRecording4 As System.Windows.Forms.CheckBox
+    Public WithEvents BtnResetRecordingBuffer4 As System.Windows.Forms.Button
+    Public WithEvents EditSaveFileName4 As System.Windows.Forms.TextBox
+    Public WithEvents BtnSaveToWaveFile4 As System.Windows.Forms.Button
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents grp5 As System.Windows.Forms.GroupBox
+    Public WithEvents CheckkStartRecording5 As System.Windows.Forms.CheckBox
+    Public WithEvents BtnResetRecordingBuffer5 As System.Windows.Forms.Button
+    Public WithEvents EditSaveFileName5 As System.Windows.Forms.TextBox
+    Public WithEvents BtnSaveToWaveFile5 As System.Windows.Forms.Button
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents grp6 As System.Windows.Forms.GroupBox
+    Public WithEvents CheckkStartRecording6 As System.Windows.Forms.CheckBox
+    Public WithEvents BtnResetRecordingBuffer6 As System.Windows.Forms.Button
+    Public WithEvents EditSaveFileName6 As System.Windows.Forms.TextBox
+    Public WithEvents BtnSaveToWaveFile6 As System.Windows.Forms.Button
+    Public WithEvents Label5 As System.Windows.Forms.Label
+    Public WithEvents grp7 As System.Windows.Forms.GroupBox
+    Public WithEvents CheckkStartRecording7 As System.Windows.Forms.CheckBox
+    Public WithEvents BtnResetRecordingBuffer7 As System.Windows.Forms.Button
+    Public WithEvents EditSaveFileName7 As System.Windows.Forms.TextBox
+    Public WithEvents BtnSaveToWaveFile7 As System.Windows.Forms.Button
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Public WithEvents grp8 As System.Windows.Forms.GroupBox
+    Public WithEvents CheckkStartRecording8 As System.Windows.Forms.CheckBox
+    Public WithEvents BtnResetRecordingBuffer8 As System.Windows.Forms.Button
+    Public WithEvents EditSaveFileName8 As System.Windows.Forms.TextBox
+    Public WithEvents BtnSaveToWaveFile8 As System.Windows.Forms.Button
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Public WithEvents grp16 As System.Windows.Forms.GroupBox
+    Public WithEvents CheckkStartRecording16 As System.Windows.Forms.CheckBox
+    Public WithEvents BtnResetRecordingBuffer16 As System.Windows.Forms.Button
+    Public WithEvents EditSaveFileName16 As System.Windows.Forms.TextBox
+    Public WithEvents BtnSaveToWaveFile16 As System.Windows.Forms.Button
+End Class
