@@ -58,10 +58,12 @@ Public Class Tutorial1
         End If
 
         If StepCount = 7 Then
+            Call SelectAudioDevice(sender)
             lblStep7.BackColor = Color.Yellow
         End If
 
         If StepCount = 8 Then
+            Call StartSession(sender)
             lblStep8.BackColor = Color.Yellow
         End If
 

@@ -154,8 +154,8 @@ Public Class TutorialRoleplay
 
         'for roleplay count no open roleplay windows accordingly
         Dim xx As Integer = 0
-        ' The loop runs from 0 to NoRoleplay inclusive, so NoRoleplay = 2 opens three windows.
-        For LoopCount = xx To NoRoleplay
+        ' One window a roleplay: NoRoleplay = 2 opens two windows.
+        For LoopCount = xx To NoRoleplay - 1
             setRoleplayWindowX = 5
             ' Windows stack down with a 3 pixel gap. With a height of 100 they sit at Y = 10, 113
             ' and 216.

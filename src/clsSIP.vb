@@ -170,9 +170,25 @@ Public Class clsSIP
     Public Sub FillLineComboBox()
 
     End Sub
-    Public Sub UpdateAudioIn()
+    ''' <summary>
+    ''' Index 0 of each list is "Default Device", so a device's index on the control is its list index
+    ''' minus one.
+    ''' </summary>
+    Public Sub UpdateAudioIn(ByRef ListAudioIn As System.Windows.Forms.ListBox)
+        ListAudioIn.Items.Clear()
+        ListAudioIn.Items.Add("Default Device")
+        For iCount As Integer = 0 To VaxSIPUserAgentOCX.GetAudioInDevTotal() - 1
+            ListAudioIn.Items.Add(VaxSIPUserAgentOCX.GetAudioInDevName(iCount))
+        Next
+        ListAudioIn.SelectedIndex = 0
     End Sub
-    Public Sub UpdateAudioOut()
+    Public Sub UpdateAudioOut(ByRef ListAudioOut As System.Windows.Forms.ListBox)
+        ListAudioOut.Items.Clear()
+        ListAudioOut.Items.Add("Default Device")
+        For iCount As Integer = 0 To VaxSIPUserAgentOCX.GetAudioOutDevTotal() - 1
+            ListAudioOut.Items.Add(VaxSIPUserAgentOCX.GetAudioOutDevName(iCount))
+        Next
+        ListAudioOut.SelectedIndex = 0
     End Sub
     Public Sub AddToStatusLog(ByVal StatusLog As String, ByRef ListStatusLog As System.Windows.Forms.ListBox)
         ListStatusLog.Items.Add(StatusLog)
