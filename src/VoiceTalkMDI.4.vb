@@ -10,20 +10,21 @@ Partial Public Class VoiceTalkMDI
         iniFilePath = Application.StartupPath
         ProjectFolder = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & ProjectName
         IO.Directory.CreateDirectory(ProjectFolder)
+        ' The window closes once its Load has ended: a form cannot be closed while it is being shown.
         If Not IO.File.Exists(iniFilePath & "\admin.ini") Then
             LoadIniParams()
-            Me.Close()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
             Exit Sub
         End If
         LoadIniParams()
         isNewInstall()
         If freezeMDI Then
-            Me.Close()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
             Exit Sub
         End If
         If CheckLicx() = False Then
             MsgBox("The product key is not valid. The application will now close.", MsgBoxStyle.Critical, productName)
-            Me.Close()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
             Exit Sub
         End If
         Me.Text = productName & " - " & companyName
@@ -52,17 +53,14 @@ Partial Public Class VoiceTalkMDI
     End Sub
 
     Private Sub ToolBarMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolBarMenu.Click
-        ToolBarMenu.Checked = Not ToolBarMenu.Checked
         ToolStrip.Visible = ToolBarMenu.Checked
     End Sub
 
     Private Sub StatusbarMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles StatusbarMenu.Click
-        StatusbarMenu.Checked = Not StatusbarMenu.Checked
         StatusStrip.Visible = StatusbarMenu.Checked
     End Sub
 
     Private Sub SidePanelToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SidePanelToolStripMenuItem.Click
-        SidePanelToolStripMenuItem.Checked = Not SidePanelToolStripMenuItem.Checked
         pnlToolBox.Visible = SidePanelToolStripMenuItem.Checked
     End Sub
 
@@ -261,7 +259,8 @@ Partial Public Class VoiceTalkMDI
 
     ''' <summary>
     ''' Each side-panel box and its menu item show or hide the same window and stay in step; the
-    ''' windows tick both themselves when they load and untick both when they are closed.
+    ''' windows tick both themselves when they load and untick both when they are closed. The menu
+    ''' items tick themselves on click.
     ''' </summary>
     Private Sub ShowOrHide(ByVal Child As Form, ByVal Show As Boolean)
         If Show And Not Child.Visible Then
@@ -281,7 +280,7 @@ Partial Public Class VoiceTalkMDI
     End Sub
 
     Private Sub LinesTBMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles LinesTBMenu.Click
-        chkLines.Checked = Not LinesTBMenu.Checked
+        chkLines.Checked = LinesTBMenu.Checked
     End Sub
 
     Private Sub chkSessionStatus_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkSessionStatus.CheckedChanged
@@ -290,7 +289,7 @@ Partial Public Class VoiceTalkMDI
     End Sub
 
     Private Sub SessionStatusLogToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SessionStatusLogToolStripMenuItem.Click
-        chkSessionStatus.Checked = Not SessionStatusLogToolStripMenuItem.Checked
+        chkSessionStatus.Checked = SessionStatusLogToolStripMenuItem.Checked
     End Sub
 
     Private Sub chkLineStatus_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkLineStatus.CheckedChanged
@@ -299,7 +298,7 @@ Partial Public Class VoiceTalkMDI
     End Sub
 
     Private Sub LineStatusLogToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles LineStatusLogToolStripMenuItem.Click
-        chkLineStatus.Checked = Not LineStatusLogToolStripMenuItem.Checked
+        chkLineStatus.Checked = LineStatusLogToolStripMenuItem.Checked
     End Sub
 
     Private Sub AudioSetupMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AudioSetupMenu.Click

@@ -325,7 +325,7 @@ Namespace AxVAXSIPUSERAGENTOCXLib
             For i As Integer = 0 To Lines.Length - 1
                 If IsWaveFilePlaying(i) AndAlso Lines(i).Listen Then loudest = Math.Max(loudest, Peak(Lines(i).PlayData, Lines(i).PlayPos))
             Next
-            Return Math.Min(100, loudest * 100 \ 32768 * SpkVolume \ 255)
+            Return Math.Min(100, (loudest * 100 \ 32768) * SpkVolume \ 255)
         End Function
 
         ''' <summary>Level 0 to 100 of the input device now.</summary>
@@ -343,7 +343,7 @@ Namespace AxVAXSIPUSERAGENTOCXLib
         End Function
 
         Private Function MicGain() As Integer
-            Return 100 * MicVolume \ 255 * If(MicBoost, 2, 1)
+            Return (100 * MicVolume \ 255) * If(MicBoost, 2, 1)
         End Function
 
         Private Function Now8k() As Long
