@@ -103,7 +103,7 @@ Partial Public Class frmSessionSetup
                 pbCalling9.BackColor = Color.Yellow
 
                 chkUser9.Checked = True
-                MainForm.Dial(8, "108", ListStatusLog)
+                MainForm.Dial(8, "109", ListStatusLog)
             End If
 
             If chkUser10.Checked = True Then
@@ -111,7 +111,7 @@ Partial Public Class frmSessionSetup
                 pbCalling10.BackColor = Color.Yellow
 
                 chkUser10.Checked = True
-                MainForm.Dial(9, "108", ListStatusLog)
+                MainForm.Dial(9, "110", ListStatusLog)
             End If
 
             If chkUser11.Checked = True Then
@@ -119,7 +119,7 @@ Partial Public Class frmSessionSetup
                 pbCalling11.BackColor = Color.Yellow
 
                 chkUser11.Checked = True
-                MainForm.Dial(10, "108", ListStatusLog)
+                MainForm.Dial(10, "111", ListStatusLog)
             End If
 
             If chkUser12.Checked = True Then
@@ -127,7 +127,7 @@ Partial Public Class frmSessionSetup
                 pbCalling12.BackColor = Color.Yellow
 
                 chkUser12.Checked = True
-                MainForm.Dial(11, "108", ListStatusLog)
+                MainForm.Dial(11, "112", ListStatusLog)
             End If
 
             If chkUser13.Checked = True Then
@@ -135,7 +135,7 @@ Partial Public Class frmSessionSetup
                 pbCalling13.BackColor = Color.Yellow
 
                 chkUser13.Checked = True
-                MainForm.Dial(12, "108", ListStatusLog)
+                MainForm.Dial(12, "113", ListStatusLog)
             End If
 
             If chkUser14.Checked = True Then
@@ -143,7 +143,7 @@ Partial Public Class frmSessionSetup
                 pbCalling14.BackColor = Color.Yellow
 
                 chkUser14.Checked = True
-                MainForm.Dial(13, "108", ListStatusLog)
+                MainForm.Dial(13, "114", ListStatusLog)
             End If
 
             If chkUser15.Checked = True Then
@@ -151,7 +151,7 @@ Partial Public Class frmSessionSetup
                 pbCalling15.BackColor = Color.Yellow
 
                 chkUser15.Checked = True
-                MainForm.Dial(14, "108", ListStatusLog)
+                MainForm.Dial(14, "115", ListStatusLog)
             End If
 
             If chkUser16.Checked = True Then
@@ -159,7 +159,7 @@ Partial Public Class frmSessionSetup
                 pbCalling16.BackColor = Color.Yellow
 
                 chkUser16.Checked = True
-                MainForm.Dial(15, "108", ListStatusLog)
+                MainForm.Dial(15, "116", ListStatusLog)
             End If
             
             ' The timer starts only after every ticked station has been dialed, so progress

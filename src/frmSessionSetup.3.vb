@@ -118,7 +118,7 @@ Partial Public Class frmSessionSetup
 
                 pbCalling10.Enabled = False
                 pbCalling10.BackColor = Color.Transparent
-                chkUser1.Checked = False
+                chkUser10.Checked = False
 
                 bHangUp = MainForm.HangUp(9)
             End If
@@ -127,7 +127,7 @@ Partial Public Class frmSessionSetup
 
                 pbCalling11.Enabled = False
                 pbCalling11.BackColor = Color.Transparent
-                chkUser1.Checked = False
+                chkUser11.Checked = False
 
                 bHangUp = MainForm.HangUp(10)
             End If
@@ -136,7 +136,7 @@ Partial Public Class frmSessionSetup
 
                 pbCalling12.Enabled = False
                 pbCalling12.BackColor = Color.Transparent
-                chkUser1.Checked = False
+                chkUser12.Checked = False
 
                 bHangUp = MainForm.HangUp(11)
             End If
@@ -145,7 +145,7 @@ Partial Public Class frmSessionSetup
 
                 pbCalling13.Enabled = False
                 pbCalling13.BackColor = Color.Transparent
-                chkUser1.Checked = False
+                chkUser13.Checked = False
 
                 bHangUp = MainForm.HangUp(12)
             End If
@@ -154,7 +154,7 @@ Partial Public Class frmSessionSetup
 
                 pbCalling14.Enabled = False
                 pbCalling14.BackColor = Color.Transparent
-                chkUser1.Checked = False
+                chkUser14.Checked = False
 
                 bHangUp = MainForm.HangUp(13)
             End If
@@ -163,7 +163,7 @@ Partial Public Class frmSessionSetup
 
                 pbCalling15.Enabled = False
                 pbCalling15.BackColor = Color.Transparent
-                chkUser1.Checked = False
+                chkUser15.Checked = False
 
                 bHangUp = MainForm.HangUp(14)
             End If
@@ -172,7 +172,7 @@ Partial Public Class frmSessionSetup
 
                 pbCalling16.Enabled = False
                 pbCalling16.BackColor = Color.Transparent
-                chkUser1.Checked = False
+                chkUser16.Checked = False
 
                 bHangUp = MainForm.HangUp(15)
             End If
