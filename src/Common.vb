@@ -174,6 +174,13 @@ Public Class Common
 
     Public Shared Property RecordingsListForPlayback() As DataTable
         Get
+            ' Made once, on first use, with the columns the recorder fills and playback reads.
+            If recordingsList Is Nothing Then
+                recordingsList = New DataTable("Recordings")
+                recordingsList.Columns.Add("RecordingIndex", GetType(System.Int32))
+                recordingsList.Columns.Add("LineNo", GetType(System.Int32))
+                recordingsList.Columns.Add("RecordingFileName", GetType(System.String))
+            End If
             Return recordingsList
         End Get
         Set(ByVal Value As DataTable)

@@ -192,6 +192,7 @@ Partial Public Class VoiceTalkMDI
         btnRecordLine.Visible = True
         MasterRecordMenu.Enabled = True
         btnMasterRecord.Visible = True
+        btnSpeechAnalyser.Visible = True
     End Sub
 
     ''' <summary>
@@ -317,6 +318,93 @@ Partial Public Class VoiceTalkMDI
         StatSpkProgBar.Value = MainForm.GetSpkProgress()
         StatMicProgBar.Value = MainForm.GetMicProgress()
         If isVoiceAnalyserInit Then frmTalkVoiceAnalysisServer.AddToBuffer(StatSpkProgBar.Value)
+    End Sub
+
+#End Region
+
+#Region "Recording and playback"
+
+    Private Sub RecordLineMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RecordLineMenu.Click, btnRecordLine.Click
+        ShowOrHide(RecordVoice, True)
+    End Sub
+
+    ''' <summary>
+    ''' Master record records every busy line of the session at once; Common.isRecording is set
+    ''' while it runs. Pause and Resume stop and restart the recording of those lines; Stop saves
+    ''' each one in the session folder and lists it for playback.
+    ''' </summary>
+    Private MasterRecordLines As New List(Of Integer)
+
+    Private Sub MasterRecordMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MasterRecordMenu.Click, btnMasterRecord.Click
+        MasterRecordLines.Clear()
+        For LineNo As Integer = 0 To TotalLines - 1
+            If MainForm.VaxSIPUserAgentOCX.IsLineBusy(LineNo) Then
+                MainForm.Reset(LineNo)
+                If MainForm.StartRecord(LineNo, True) Then MasterRecordLines.Add(LineNo)
+            End If
+        Next
+        isRecording = MasterRecordLines.Count > 0
+        PauseMenu.Enabled = isRecording
+        StopMenu.Enabled = isRecording
+        StopAndPlaybackMenu.Enabled = isRecording
+        ResumeMenu.Enabled = False
+    End Sub
+
+    Private Sub PauseMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PauseMenu.Click
+        If Not isRecording Then Exit Sub
+        For Each LineNo As Integer In MasterRecordLines
+            MainForm.StartRecord(LineNo, False)
+        Next
+        PauseMenu.Enabled = False
+        ResumeMenu.Enabled = True
+    End Sub
+
+    Private Sub ResumeMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ResumeMenu.Click
+        If Not isRecording Then Exit Sub
+        For Each LineNo As Integer In MasterRecordLines
+            MainForm.StartRecord(LineNo, True)
+        Next
+        PauseMenu.Enabled = True
+        ResumeMenu.Enabled = False
+    End Sub
+
+    Private Sub StopMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles StopMenu.Click
+        If Not isRecording Then Exit Sub
+        Dim Stamp As String = Now.ToString("dd_MM_yy@HH_mm_ss")
+        For Each LineNo As Integer In MasterRecordLines
+            MainForm.StartRecord(LineNo, False)
+            Dim FileName As String = ProjectName & "_Line" & (LineNo + 1).ToString() & "(" & Stamp & ")"
+            If MainForm.SaveRecording(LineNo, FileName) Then
+                RecordingsListForPlayback.Rows.Add(RecordingsListForPlayback.Rows.Count, LineNo, FileName)
+            End If
+        Next
+        isRecording = False
+        PauseMenu.Enabled = False
+        ResumeMenu.Enabled = False
+        StopMenu.Enabled = False
+        StopAndPlaybackMenu.Enabled = False
+    End Sub
+
+    Private Sub StopAndPlaybackMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles StopAndPlaybackMenu.Click
+        StopMenu_Click(sender, e)
+        ShowOrHide(frmPlayBack, True)
+    End Sub
+
+    Private Sub StopAndPlaybackLineMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles StopAndPlaybackLineMenu.Click, btnPlayBack.Click
+        ShowOrHide(frmPlayBack, True)
+    End Sub
+
+    ''' <summary>
+    ''' The speech analyser draws the speaker level, which this window's timer feeds it.
+    ''' </summary>
+    Private Sub SpeechAnaliserMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SpeechAnaliserMenu.Click, btnSpeechAnalyser.Click
+        chkSpeech.Visible = True
+        chkSpeech.Checked = True
+    End Sub
+
+    Private Sub chkSpeech_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkSpeech.CheckedChanged
+        ShowOrHide(frmTalkVoiceAnalysisServer, chkSpeech.Checked)
+        isVoiceAnalyserInit = chkSpeech.Checked
     End Sub
 
 #End Region

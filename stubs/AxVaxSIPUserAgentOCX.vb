@@ -416,12 +416,6 @@ Namespace AxVAXSIPUSERAGENTOCXLib
             Return True
         End Function
 
-        Public Function GetRecordingLength(ByVal lineNo As Integer) As Integer
-            If Not CheckLine(lineNo) Then Return 0
-            Advance(lineNo)
-            Return Lines(lineNo).RecordBuffer.Count * 1000 \ SampleRate
-        End Function
-
         ''' <summary>Writes the line's recording as a 16-bit 8 kHz mono PCM WAV with a 44-byte header.</summary>
         Public Function SaveRecordingToWaveFile(ByVal lineNo As Integer, ByVal fileName As String) As Boolean
             If Not CheckLine(lineNo) Then Return False

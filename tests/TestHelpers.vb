@@ -46,6 +46,7 @@ Public Module TestHelpers
     ''' </summary>
     Public Function OpenMainWindow() As VoiceTalkMDI
         LoadSettings()
+        CloseDefaultForms()
         Dim forms As VoiceTalk.My.MyProject.MyForms = VoiceTalk.My.MyProject.Forms
         Dim window As New MainWindowBehindGate()
         GetType(VoiceTalk.My.MyProject.MyForms).GetField("m_VoiceTalkMDI", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(forms, window)
@@ -53,6 +54,23 @@ Public Module TestHelpers
         Pump(50)
         Return window
     End Function
+
+    ''' <summary>
+    ''' Disposes the program's default form instances left by an earlier test, so that each test
+    ''' starts with new windows.
+    ''' </summary>
+    Public Sub CloseDefaultForms()
+        Dim forms As VoiceTalk.My.MyProject.MyForms = VoiceTalk.My.MyProject.Forms
+        For Each field As FieldInfo In GetType(VoiceTalk.My.MyProject.MyForms).GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
+            Dim form As Form = TryCast(field.GetValue(forms), Form)
+            If form Is Nothing OrElse form.IsDisposed OrElse TypeOf form Is MainForm Then Continue For
+            Dim flagClose As FieldInfo = form.GetType().GetField("flagClose")
+            If flagClose IsNot Nothing Then flagClose.SetValue(form, True)
+            form.Dispose()
+            field.SetValue(forms, Nothing)
+        Next
+        Pump(20)
+    End Sub
 
     ''' <summary>Lets the message loop run for the given time.</summary>
     Public Sub Pump(ByVal milliseconds As Integer)
