@@ -628,6 +628,7 @@ Public Class Common
             objLicxFileStream = New IO.FileStream(Application.StartupPath & "\wl1cck34.dll", IO.FileMode.Open, IO.FileAccess.Read)
             Dim objStreamReader As New IO.StreamReader(objLicxFileStream)
             companyDetails = objStreamReader.ReadToEnd
+            objStreamReader.Close()
             companyLogo = objIniFile.ReadString("VoiceTalk", "CompanyLogo")
             User = objIniFile.ReadString("VoiceTalk", "LoginUserName")
             Passoerd = objIniFile.ReadString("VoiceTalk", "LoginPassword")

@@ -31,7 +31,7 @@ Public Class RoleplayNo
     Private Sub btnStart_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnStart.Click
         Dim Count As Integer
         If Not Integer.TryParse(cmbCount.Text, Count) OrElse Count < 1 OrElse Count > MaxRoleplays Then
-            MsgBox("Please choose between 1 and " & MaxRoleplays.ToString() & " roleplays.", MsgBoxStyle.Exclamation, productName)
+            MsgBox("Please choose between 1 and " & MaxRoleplays.ToString() & " roleplays.", MsgBoxStyle.Exclamation, Common.productName)
             Exit Sub
         End If
         NoRoleplay = Count

@@ -23,11 +23,11 @@ Partial Public Class VoiceTalkMDI
             Exit Sub
         End If
         If CheckLicx() = False Then
-            MsgBox("The product key is not valid. The application will now close.", MsgBoxStyle.Critical, productName)
+            MsgBox("The product key is not valid. The application will now close.", MsgBoxStyle.Critical, Common.productName)
             Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
             Exit Sub
         End If
-        Me.Text = productName & " - " & companyName
+        Me.Text = Common.productName & " - " & Common.companyName
         ShowSessionInfo()
         EditMenu.Enabled = True
         WindowsMenu.Enabled = True
@@ -49,7 +49,7 @@ Partial Public Class VoiceTalkMDI
     End Sub
 
     Private Sub AboutMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AboutMenu.Click
-        MsgBox(productName & vbCrLf & companyName & vbCrLf & vbCrLf & companyDetails, MsgBoxStyle.Information, "About " & productName)
+        MsgBox(Common.productName & vbCrLf & Common.companyName & vbCrLf & vbCrLf & companyDetails, MsgBoxStyle.Information, "About " & Common.productName)
     End Sub
 
     Private Sub ToolBarMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolBarMenu.Click
@@ -136,7 +136,7 @@ Partial Public Class VoiceTalkMDI
     ''' GetHash. A refused sign-in leaves LoggedOn False.
     ''' </summary>
     Public Sub NewSession(ByVal sender As Object, ByVal flag As Boolean)
-        Dim LoginForm As New Form With {.Text = productName & " - Login", .FormBorderStyle = FormBorderStyle.FixedDialog, .ClientSize = New Size(260, 110), .StartPosition = FormStartPosition.CenterParent}
+        Dim LoginForm As New Form With {.Text = Common.productName & " - Login", .FormBorderStyle = FormBorderStyle.FixedDialog, .ClientSize = New Size(260, 110), .StartPosition = FormStartPosition.CenterParent}
         Dim txtUser As New TextBox With {.Name = "txtUser", .Location = New Point(90, 12), .Width = 155}
         Dim txtPassword As New TextBox With {.Name = "txtPassword", .Location = New Point(90, 42), .Width = 155, .UseSystemPasswordChar = True}
         Dim btnOK As New Button With {.Text = "OK", .Location = New Point(90, 75), .DialogResult = DialogResult.OK}
@@ -150,16 +150,16 @@ Partial Public Class VoiceTalkMDI
             LoggedOn = True
         Else
             LoggedOn = False
-            MsgBox("Login Failed!", MsgBoxStyle.Critical, productName & " - Login")
+            MsgBox("Login Failed!", MsgBoxStyle.Critical, Common.productName & " - Login")
         End If
         ShowSessionInfo()
     End Sub
 
     Public Sub SelectSessionName(ByVal sender As Object, ByVal flag As Boolean)
         If Not LoggedOn Then Exit Sub
-        Dim Name As String = InputBox("Session name:", productName, ProjectName).Trim()
-        If Name = "" Then Exit Sub
-        ProjectName = Name
+        Dim NewName As String = InputBox("Session name:", Common.productName, ProjectName).Trim()
+        If NewName = "" Then Exit Sub
+        ProjectName = NewName
         ShowSessionInfo()
     End Sub
 
@@ -181,7 +181,7 @@ Partial Public Class VoiceTalkMDI
 
     Public Sub LaunchSession(ByVal sender As Object, ByVal flag As Boolean)
         If Not LoggedOn Then
-            MsgBox("Please log in to start a session.", MsgBoxStyle.Exclamation, productName)
+            MsgBox("Please log in to start a session.", MsgBoxStyle.Exclamation, Common.productName)
             Exit Sub
         End If
         LaunchMDIChild(frmSessionSetup, Me, False)
@@ -231,7 +231,7 @@ Partial Public Class VoiceTalkMDI
     ''' </summary>
     Private Sub ChangePasswordMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ChangePasswordMenu.Click
         If Not LoggedOn Then Exit Sub
-        Dim NewPassword As String = InputBox("New password for " & User & ":", productName).Trim()
+        Dim NewPassword As String = InputBox("New password for " & User & ":", Common.productName).Trim()
         If NewPassword = "" Then Exit Sub
         WriteINIFile("LoginPassword", GetHash(NewPassword))
         Passoerd = GetHash(NewPassword)
@@ -239,9 +239,9 @@ Partial Public Class VoiceTalkMDI
 
     Private Sub CreateNewUserMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CreateNewUserMenu.Click
         If Not LoggedOn Then Exit Sub
-        Dim NewUser As String = InputBox("New user name:", productName).Trim().ToLower()
+        Dim NewUser As String = InputBox("New user name:", Common.productName).Trim().ToLower()
         If NewUser = "" Then Exit Sub
-        Dim NewPassword As String = InputBox("Password for " & NewUser & ":", productName).Trim()
+        Dim NewPassword As String = InputBox("Password for " & NewUser & ":", Common.productName).Trim()
         If NewPassword = "" Then Exit Sub
         WriteINIFile("LoginUserName", NewUser)
         WriteINIFile("LoginPassword", GetHash(NewPassword))
@@ -408,5 +408,16 @@ Partial Public Class VoiceTalkMDI
     End Sub
 
 #End Region
+
+    ''' <summary>
+    ''' Factory settings: the settings are read again from admin.ini, the administrator signs in, and
+    ''' the panel opens only when the sign-in passed.
+    ''' </summary>
+    Private Sub AdminPanelToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AdminPanelToolStripMenuItem.Click
+        LoadIniParams()
+        isAdminLoggedIn = False
+        LaunchMDIChild(New frmAdminLogin, Me, True)
+        If isAdminLoggedIn Then LaunchMDIChild(New frmAdminPanel, Me, False)
+    End Sub
 
 End Class

@@ -110,7 +110,8 @@ Public Class frmAdminPanel
 
             objIniFile.Write("VoiceTalk", "ProductName", txtProductName.Text.Trim)
             objIniFile.Write("VoiceTalk", "CompanyName", txtCompanyName.Text.Trim)
-            objIniFile.Write("VoiceTalk", "CompanyDetails", txtCompanyDetails.Text.Trim)
+            ' The company details are kept beside the program in wl1cck34.dll, where LoadIniParams reads them.
+            File.WriteAllText(Application.StartupPath & "\wl1cck34.dll", txtCompanyDetails.Text.Trim)
             objIniFile.Write("VoiceTalk", "CompanyLogo", imgName)
             objIniFile.Write("VoiceTalk", "LoginUserName", txtLoginUN.Text.Trim)
             ' An empty password box keeps the stored hash, as the note on the form says. Validates
@@ -172,15 +173,15 @@ Public Class frmAdminPanel
     ''' boxes get the current value so their match check passes.
     ''' </summary>
     Private Sub LoadINIInfo()
-        lblAdminPanel.Text = productName & " Administration Panel"
-        txtCompanyName.Text = companyName
+        lblAdminPanel.Text = Common.productName & " Administration Panel"
+        txtCompanyName.Text = Common.companyName
         txtCompanyDetails.Text = companyDetails
         imgName = companyLogo
         imgPath = Application.StartupPath & "\" & imgName
         If File.Exists(imgPath) Then
             pbLogo.Load(imgPath)
         End If
-        txtProductName.Text = productName
+        txtProductName.Text = Common.productName
         txtLoginUN.Text = User
         txtLoginPW.Text = String.Empty
         txtLoginPW2.Text = String.Empty
@@ -202,6 +203,7 @@ Public Class frmAdminPanel
 
     Private Sub btnEditCompanyInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEditCompanyInfo.Click
         LaunchMDIChild(My.Forms.frmCompanyDetails, My.Forms.VoiceTalkMDI, True)
+        txtCompanyDetails.Text = companyDetails
     End Sub
 
 #End Region

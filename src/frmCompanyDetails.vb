@@ -34,7 +34,7 @@ Public Class frmCompanyDetails
             Me.Close()
         Catch ex As Exception
             LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
-            MsgBox("The company details could not be saved.", MsgBoxStyle.Critical, productName)
+            MsgBox("The company details could not be saved.", MsgBoxStyle.Critical, Common.productName)
         End Try
     End Sub
 

@@ -21,6 +21,7 @@ Public Class RecordingTests
     Public Sub Dispose() Implements IDisposable.Dispose
         recorder.Close()
         SignOutEngine()
+        CloseDefaultForms()
         window.Close()
     End Sub
 

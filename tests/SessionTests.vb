@@ -11,6 +11,7 @@ Public Class SessionTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         SignOutEngine()
+        CloseDefaultForms()
         window.Close()
     End Sub
 

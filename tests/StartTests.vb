@@ -75,6 +75,7 @@ Public Class StartTests
             Pump(50)
             Assert.Empty(window.MdiChildren)
         Finally
+            CloseDefaultForms()
             window.Close()
         End Try
     End Sub

@@ -89,6 +89,7 @@ Public Module TestHelpers
     Public Function AnswerDialogs(ByVal action As Action, Optional ByVal answer As Action(Of Form, String) = Nothing) As List(Of String)
         Dim seen As New List(Of String)
         Dim handled As New HashSet(Of Form)
+        Dim failure As Exception = Nothing
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
@@ -96,8 +97,15 @@ Public Module TestHelpers
                                            handled.Add(dialog)
                                            Dim text As String = DialogText(dialog)
                                            seen.Add(text)
-                                           If answer IsNot Nothing Then answer(dialog, text)
-                                           If Not dialog.IsDisposed AndAlso dialog.Visible Then dialog.Close()
+                                           ' Answered after this tick, so that a dialog the answer opens is met by a later tick.
+                                           dialog.BeginInvoke(New MethodInvoker(Sub()
+                                                                                    Try
+                                                                                        If answer IsNot Nothing Then answer(dialog, text)
+                                                                                    Catch ex As Exception
+                                                                                        failure = ex
+                                                                                    End Try
+                                                                                    If Not dialog.IsDisposed AndAlso dialog.Visible Then dialog.Close()
+                                                                                End Sub))
                                        End If
                                    Next
                                End Sub
@@ -108,8 +116,20 @@ Public Module TestHelpers
             timer.Stop()
             timer.Dispose()
         End Try
+        If failure IsNot Nothing Then Throw New Exception("A dialog's answer failed", failure)
         Return seen
     End Function
+
+    ''' <summary>Presses the button with the given caption on a dialog or message box.</summary>
+    Public Sub Press(ByVal dialog As Control, ByVal caption As String)
+        For Each child As Control In dialog.Controls
+            If TypeOf child Is Button AndAlso child.Text.Replace("&", "") = caption Then
+                CType(child, Button).PerformClick()
+                Exit Sub
+            End If
+            Press(child, caption)
+        Next
+    End Sub
 
     Private Function DialogText(ByVal dialog As Form) As String
         Dim field As FieldInfo = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
