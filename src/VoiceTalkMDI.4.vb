@@ -420,4 +420,51 @@ Partial Public Class VoiceTalkMDI
         If isAdminLoggedIn Then LaunchMDIChild(New frmAdminPanel, Me, False)
     End Sub
 
+#Region "Roleplays"
+
+    ''' <summary>
+    ''' Asks for the number of roleplays and opens their windows one under the other, as the
+    ''' roleplay wizard does.
+    ''' </summary>
+    Private Sub RoleplayToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RoleplayToolStripMenuItem.Click, btnRoleplaySetup.Click
+        LaunchMDIChild(RoleplayNo, Me, True)
+        If Not isRoleplay Then Exit Sub
+        For LoopCount As Integer = 0 To NoRoleplay - 1
+            setRoleplayWindowX = 5
+            setRoleplayWindowY = 10 + LoopCount * frmRoleplaySetup.Height + 3 * LoopCount
+            LaunchRoleplay(New frmRoleplaySetup, Me, False)
+        Next
+        grpRoleplay.Visible = True
+    End Sub
+
+    Private Sub RoleplaySetupWizardToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RoleplaySetupWizardToolStripMenuItem.Click
+        LaunchMDIChild(New TutorialRoleplay, Me, False)
+    End Sub
+
+    Private Sub chkRP1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkRP1.CheckedChanged
+        If sender.Checked = True Then
+            MainForm.Dial(1, "120", MainForm.ListStatusLog)
+        Else
+            MainForm.HangUp(1)
+        End If
+    End Sub
+
+    Private Sub chkRP2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkRP2.CheckedChanged
+        If sender.Checked = True Then
+            MainForm.Dial(2, "121", MainForm.ListStatusLog)
+        Else
+            MainForm.HangUp(2)
+        End If
+    End Sub
+
+    Private Sub chkRP3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkRP3.CheckedChanged
+        If sender.Checked = True Then
+            MainForm.Dial(3, "122", MainForm.ListStatusLog)
+        Else
+            MainForm.HangUp(3)
+        End If
+    End Sub
+
+#End Region
+
 End Class

@@ -417,6 +417,10 @@ Partial Public Class frmRoleplaySetup
                 chkUser16.Checked = False
                 Call HangUp(15)
             End If
+            ' The instructor's box ends the instructor's call when it is unticked.
+            If chkInstructor.Checked = True Then
+                chkInstructor.Checked = False
+            End If
 
         Catch objException As System.Exception
             LoggerTech( _
