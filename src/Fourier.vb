@@ -69,12 +69,12 @@ Public Class Fourier
 
         For i = 1 To n - 1 Step 2
             If (j > i) Then
+                tSwap = aTmpData(CInt(j - 1))
+                aTmpData(CInt(j - 1)) = aTmpData(CInt(i - 1))
+                aTmpData(CInt(i - 1)) = tSwap
                 tSwap = aTmpData(CInt(j))
                 aTmpData(CInt(j)) = aTmpData(CInt(i))
                 aTmpData(CInt(i)) = tSwap
-                tSwap = aTmpData(CInt(j + 1))
-                aTmpData(CInt(j + 1)) = aTmpData(CInt(i + 1))
-                aTmpData(CInt(i + 1)) = tSwap
             End If
 
             m = CLng(n / 2)

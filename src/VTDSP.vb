@@ -61,6 +61,7 @@ Public Class VTDSP
                     lar.Add(0)
                 Next
                 oFourier.Data = lar
+                oFourier.Sign = 1
                 oFourier.BuildFFT()
                 oFourier.BuildSpectrum()
                 Me.maFFT = oFourier.Spectrum

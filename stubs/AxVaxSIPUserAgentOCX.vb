@@ -92,7 +92,8 @@ Namespace AxVAXSIPUSERAGENTOCXLib
         Public Function Initialize(ByVal bindToListenIP As Boolean, ByVal listenIP As String, ByVal listenPort As Integer, ByVal fromURI As String,
                                    ByVal outboundProxy As String, ByVal sipProxy As String, ByVal loginId As String, ByVal loginPwd As String,
                                    ByVal useSoundDevice As Boolean, ByVal totalLines As Integer) As Boolean
-            If IsInitialized Then UnInitialize()
+            ' An agent that already runs is left as it is, with its lines and calls.
+            If IsInitialized Then Return True
             If fromURI Is Nothing OrElse fromURI.IndexOf("sip:", StringComparison.OrdinalIgnoreCase) < 0 OrElse fromURI.IndexOf("@"c) < 0 Then Return Fail(22)
             If totalLines < 1 Then Return Fail(33)
             SyncLock UsedPorts
@@ -142,6 +143,7 @@ Namespace AxVAXSIPUSERAGENTOCXLib
         Public Function OpenLine(ByVal lineNo As Integer, ByVal bindToRTPListenIP As Boolean, ByVal rtpListenIP As String, ByVal rtpListenPort As Integer) As Boolean
             If Not IsInitialized Then Return Fail(10)
             If lineNo < 0 OrElse lineNo >= Lines.Length Then Return Fail(29)
+            If Lines(lineNo).IsOpen AndAlso Lines(lineNo).RtpPort = rtpListenPort Then Return True
             SyncLock UsedPorts
                 If UsedPorts.Contains(rtpListenPort) Then Return Fail(11)
                 If Lines(lineNo).IsOpen Then UsedPorts.Remove(Lines(lineNo).RtpPort)
