@@ -103,6 +103,31 @@ Public Class SessionTests
         volume.Close()
     End Sub
 
+    <Fact>
+    Public Sub TheSetupWizardWalksItsEightStepsToFinish()
+        window.SessionSetupWizardToolStripMenuItem.PerformClick()
+        Dim wizard As Tutorial1 = window.MdiChildren.OfType(Of Tutorial1)().Single()
+        Dim seen As List(Of String) = AnswerDialogs(Sub()
+                                                        For StepNo As Integer = 1 To 8
+                                                            wizard.btnNext.PerformClick()
+                                                        Next
+                                                    End Sub,
+                                                    Sub(dialog, text)
+                                                        If dialog.Controls.ContainsKey("txtUser") Then
+                                                            dialog.Controls("txtUser").Text = "trainer"
+                                                            dialog.Controls("txtPassword").Text = "trainer"
+                                                            dialog.AcceptButton.PerformClick()
+                                                        ElseIf TypeOf dialog Is AudioDeviceSetup Then
+                                                            CType(dialog, AudioDeviceSetup).btnSaveAudio.PerformClick()
+                                                        End If
+                                                    End Sub)
+        Assert.True(LoggedOn)
+        Assert.True(AudioDeviceSelected)
+        Assert.True(wizard.btnFinish.Visible)
+        Assert.False(wizard.btnNext.Visible)
+        Assert.True(VoiceTalk.My.MyProject.Forms.frmSessionSetup.Visible)
+    End Sub
+
     Private Shared Function StatusLog() As StatusLog
         Return VoiceTalk.My.MyProject.Forms.StatusLog
     End Function

@@ -61,7 +61,13 @@ Public Module TestHelpers
     ''' </summary>
     Public Sub CloseDefaultForms()
         Dim forms As VoiceTalk.My.MyProject.MyForms = VoiceTalk.My.MyProject.Forms
-        For Each field As FieldInfo In GetType(VoiceTalk.My.MyProject.MyForms).GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
+        For Each child As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.MdiParent IsNot Nothing AndAlso VoiceTalk.My.MyProject.Forms.m_VoiceTalkMDI IsNot Nothing).ToList()
+            Dim flagClose As FieldInfo = child.GetType().GetField("flagClose")
+            If flagClose IsNot Nothing Then flagClose.SetValue(child, True)
+            child.Dispose()
+        Next
+        ' The main window goes last: the other windows reach it while they close.
+        For Each field As FieldInfo In GetType(VoiceTalk.My.MyProject.MyForms).GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).OrderBy(Function(f) f.Name = "m_VoiceTalkMDI")
             Dim form As Form = TryCast(field.GetValue(forms), Form)
             If form Is Nothing OrElse form.IsDisposed OrElse TypeOf form Is MainForm Then Continue For
             Dim flagClose As FieldInfo = form.GetType().GetField("flagClose")
