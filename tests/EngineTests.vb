@@ -1,3 +1,4 @@
+<Collection("Windows")>
 Public Class EngineTests
     Implements IDisposable
 

@@ -1,3 +1,4 @@
+<Collection("Windows")>
 Public Class RoleplayTests
     Implements IDisposable
 

@@ -1,5 +1,6 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
+<Collection("Windows")>
 Public Class StartTests
 
     <Fact>
