@@ -62,6 +62,7 @@ Public Module TestHelpers
     Public Sub CloseDefaultForms()
         Dim forms As VoiceTalk.My.MyProject.MyForms = VoiceTalk.My.MyProject.Forms
         For Each child As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.MdiParent IsNot Nothing AndAlso VoiceTalk.My.MyProject.Forms.m_VoiceTalkMDI IsNot Nothing).ToList()
+            StopTimers(child)
             Dim flagClose As FieldInfo = child.GetType().GetField("flagClose")
             If flagClose IsNot Nothing Then flagClose.SetValue(child, True)
             child.Dispose()
@@ -70,12 +71,24 @@ Public Module TestHelpers
         For Each field As FieldInfo In GetType(VoiceTalk.My.MyProject.MyForms).GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).OrderBy(Function(f) f.Name = "m_VoiceTalkMDI")
             Dim form As Form = TryCast(field.GetValue(forms), Form)
             If form Is Nothing OrElse form.IsDisposed OrElse TypeOf form Is MainForm Then Continue For
+            StopTimers(form)
             Dim flagClose As FieldInfo = form.GetType().GetField("flagClose")
             If flagClose IsNot Nothing Then flagClose.SetValue(form, True)
             form.Dispose()
             field.SetValue(forms, Nothing)
         Next
         Pump(20)
+    End Sub
+
+    ''' <summary>
+    ''' Stops a window's timers: some windows only hide when closed, and their timers would go on
+    ''' reaching the main window after it is gone.
+    ''' </summary>
+    Private Sub StopTimers(ByVal form As Form)
+        For Each field As FieldInfo In form.GetType().GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
+            Dim timer As Timer = TryCast(field.GetValue(form), Timer)
+            If timer IsNot Nothing Then timer.Stop()
+        Next
     End Sub
 
     ''' <summary>Lets the message loop run for the given time.</summary>
