@@ -31,7 +31,7 @@ Partial Public Class MainForm
     End Sub
 
     Public Sub AddToStatusLog(ByVal StatusLog As String, ByRef ListStatusLog As ListBox)
-        SIP.AddToStatusLog(StatusLog, ListStatusLog)
+        SIP.AddToStatusLog(StatusLog, Common.ListStatusLog)
     End Sub
 
     Public Sub UpdateAudioIn(ByRef ListAudioIn As ListBox)

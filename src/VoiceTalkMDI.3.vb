@@ -35,7 +35,7 @@ Partial Public Class VoiceTalkMDI
     ''' The toolbar button and Index menu pass the same form Name and Text, so both open the same
     ''' help pane.
     ''' </summary>
-    Private Sub HelpToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripButton.Click
+    Private Sub HelpToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripButton.Click, HelpMenu.Click
         Common.LaunchHelp(New helpPane(Me.Name, Me.Text), Me, False)
     End Sub
 

@@ -133,7 +133,8 @@ Partial Public Class VoiceTalkMDI
 
     ''' <summary>
     ''' The Login step: the single user of admin.ini signs in, the password compared through
-    ''' GetHash. A refused sign-in leaves LoggedOn False.
+    ''' GetHash. A passed sign-in shows the session menus and enables Options, by New and by the
+    ''' setup wizard alike; a refused one leaves LoggedOn False.
     ''' </summary>
     Public Sub NewSession(ByVal sender As Object, ByVal flag As Boolean)
         Dim LoginForm As New Form With {.Text = Common.productName & " - Login", .FormBorderStyle = FormBorderStyle.FixedDialog, .ClientSize = New Size(260, 110), .StartPosition = FormStartPosition.CenterParent}
@@ -148,6 +149,15 @@ Partial Public Class VoiceTalkMDI
         If LoginForm.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
         If txtUser.Text.Trim() <> "" AndAlso txtUser.Text.Trim().ToLower() = User.Trim().ToLower() AndAlso GetHash(txtPassword.Text.Trim()) = Passoerd.Trim() Then
             LoggedOn = True
+            OptionsMenu.Enabled = True
+            OpenMenu.Enabled = True
+            OpenToolStripButton.Enabled = True
+            SaveMenu.Enabled = True
+            SaveToolStripButton.Enabled = True
+            SaveAsMenu.Enabled = True
+            ActionsMenu.Visible = True
+            SessionSetupMenu.Visible = True
+            btnSessionSetup.Visible = True
         Else
             LoggedOn = False
             MsgBox("Login Failed!", MsgBoxStyle.Critical, Common.productName & " - Login")
@@ -203,14 +213,6 @@ Partial Public Class VoiceTalkMDI
         If Not LoggedOn Then Exit Sub
         SelectSessionName(sender, True)
         SelectProjectFolder(sender, True)
-        OpenMenu.Enabled = True
-        OpenToolStripButton.Enabled = True
-        SaveMenu.Enabled = True
-        SaveToolStripButton.Enabled = True
-        SaveAsMenu.Enabled = True
-        ActionsMenu.Visible = True
-        SessionSetupMenu.Visible = True
-        btnSessionSetup.Visible = True
     End Sub
 
     Private Sub OpenMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OpenMenu.Click, OpenToolStripButton.Click
@@ -223,6 +225,7 @@ Partial Public Class VoiceTalkMDI
 
     Private Sub SignOutMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SignOutMenu.Click
         LoggedOn = False
+        OptionsMenu.Enabled = False
         ShowSessionInfo()
     End Sub
 
@@ -265,9 +268,10 @@ Partial Public Class VoiceTalkMDI
     ''' </summary>
     Private Sub ShowOrHide(ByVal Child As Form, ByVal Show As Boolean)
         If Show And Not Child.Visible Then
-            If Child.MdiParent Is Nothing Then
+            If Child.MdiParent Is Nothing AndAlso Not Child.IsHandleCreated Then
                 LaunchMDIChild(Child, Me, False)
             Else
+                Child.MdiParent = Me
                 Child.Show()
             End If
         ElseIf Not Show And Child.Visible Then

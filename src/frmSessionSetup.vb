@@ -131,7 +131,7 @@ Partial Public Class frmSessionSetup
     ''' </summary>
     Private Sub initLogs()
         Try
-            VoiceTalkMDI.LinesTBMenu.Checked = True
+            VoiceTalkMDI.chkLines.Checked = True
             Common.ListStatusLog = StatusLog.ListStatusLog
             ListViewLineStatus = CallLog.ListViewLineStatus1
             pbCalling = pbCalling1

@@ -38,6 +38,8 @@ Public Class SessionTests
         Dim session As frmSessionSetup = VoiceTalk.My.MyProject.Forms.frmSessionSetup
         Assert.True(LoggedOnToSIP)
         Assert.True(session.Visible)
+        Assert.True(window.chkLines.Checked)
+        Assert.Contains("Registering to SIP Proxy.", StatusLog().ListStatusLog.Items.Cast(Of Object)().Select(Function(item) item.ToString()))
         session.chkUser1.Checked = True
         session.chkUser9.Checked = True
         session.btnDialCall.PerformClick()
@@ -123,10 +125,26 @@ Public Class SessionTests
                                                         End If
                                                     End Sub)
         Assert.True(LoggedOn)
+        Assert.True(window.ActionsMenu.Available AndAlso window.SessionSetupMenu.Available AndAlso window.btnSessionSetup.Visible)
+        Assert.True(window.OpenMenu.Enabled AndAlso window.SaveMenu.Enabled AndAlso window.SaveAsMenu.Enabled)
+        Assert.True(window.OptionsMenu.Enabled)
+        window.SignOutMenu.PerformClick()
+        Assert.False(window.OptionsMenu.Enabled)
         Assert.True(AudioDeviceSelected)
         Assert.True(wizard.btnFinish.Visible)
         Assert.False(wizard.btnNext.Visible)
         Assert.True(VoiceTalk.My.MyProject.Forms.frmSessionSetup.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub ALogClosedWithItsCloseBoxComesBackWhenItsBoxIsTicked()
+        window.chkSessionStatus.Checked = True
+        StatusLog().Close()
+        Assert.False(window.chkSessionStatus.Checked)
+        window.chkSessionStatus.Checked = True
+        Assert.True(StatusLog().Visible)
+        Assert.Same(window, StatusLog().MdiParent)
+        Assert.False(File.Exists(Path.Combine(ProjectFolder, ProjectName & "ErrorLog.vtelog")))
     End Sub
 
     Private Shared Function StatusLog() As StatusLog

@@ -69,6 +69,10 @@ Public Class StartTests
             window.CascadeToolStripMenuItem.PerformClick()
             Assert.NotEqual(first.Top, second.Top)
 
+            window.HelpMenu.PerformClick()
+            Dim help As helpPane = Application.OpenForms.OfType(Of helpPane)().Single()
+            help.Close()
+
             Dim about As List(Of String) = AnswerDialogs(Sub() window.AboutMenu.PerformClick())
             Assert.Contains(about, Function(text) text.Contains("VoiceTalk") AndAlso text.Contains("1 High Street"))
 
