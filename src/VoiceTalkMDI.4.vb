@@ -399,11 +399,13 @@ Partial Public Class VoiceTalkMDI
     End Sub
 
     ''' <summary>
-    ''' The speech analyser draws the speaker level, which this window's timer feeds it.
+    ''' The speech analyser draws the speaker level, which this window's timer feeds it. The menu
+    ''' item and the side button show it again after it was closed.
     ''' </summary>
     Private Sub SpeechAnaliserMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SpeechAnaliserMenu.Click, btnSpeechAnalyser.Click
         chkSpeech.Visible = True
         chkSpeech.Checked = True
+        ShowOrHide(frmTalkVoiceAnalysisServer, True)
     End Sub
 
     Private Sub chkSpeech_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkSpeech.CheckedChanged

@@ -95,8 +95,9 @@ Partial Public Class frmPlayBack
         maLabels.Clear()
         maTimeStamps.Clear()
 
-        ' The status timer starts only after the drawing values are set.
+        ' The status and play-scroll timers start only after the drawing values are set.
         tStatusNotification.Enabled = True
+        tPlayScroll.Enabled = True
 
         dBytesAveraged = 100 ' some arbitrary value to set the scroll bar at 1/100th of the average percentage value
         iLargeScrollDivisions = 50

@@ -55,6 +55,7 @@ Partial Public Class frmPlayBack
         maAllSamples.Clear()
         maLabels.Clear()
         bAreaSelected = False
+        lAreaSelectionNotification.Visible = False
         For Index As Integer = 0 To myData.Length - miInputSampleSize - 1 Step miInputSampleSize
             If miBitsPerSample = 16 Then
                 maAllSamples.Add(CInt(BitConverter.ToInt16(myData, Index)))

@@ -915,7 +915,7 @@ Partial Class frmPlayBack
         'cmbLine
         '
         Me.cmbLine.FormattingEnabled = True
-        Me.cmbLine.Items.AddRange(New Object() {"Session 1", "Session 2", "Session 3", "Session 4", "Session 5", "Session 6"})
+        Me.cmbLine.Items.AddRange(New Object() {"Session 1", "Session 2", "Session 3", "Session 4", "Session 5", "Session 6", "Session 7", "Session 8", "Session 9", "Session 10", "Session 11", "Session 12", "Session 13", "Session 14", "Session 15", "Session 16"})
         Me.cmbLine.Location = New System.Drawing.Point(210, 10)
         Me.cmbLine.Name = "cmbLine"
         Me.cmbLine.Size = New System.Drawing.Size(220, 21)

@@ -4,7 +4,9 @@
 ' each line free or busy with its remote URI, codecs, volumes, mutes and options) and fails with
 ' the control's error codes. Sound: one stand-in input device whose samples come from the WAV
 ' file named by the environment variable VOICETALK_MIC_WAV (silence when unset), and one output
-' device. Everything runs in time at 8000 samples a second, 16-bit mono.
+' device. The far end of each connected call says the WAV file named by VOICETALK_FAR_WAV
+' (silence when unset), over and over from the moment the call connects: it is heard on the
+' speaker and recorded with the line. Everything runs in time at 8000 samples a second, 16-bit mono.
 Imports System.ComponentModel
 Imports System.IO
 
@@ -29,11 +31,13 @@ Namespace AxVAXSIPUSERAGENTOCXLib
             Public Recording As Boolean
             Public RecordBuffer As New List(Of Short)
             Public Clock As Long
+            Public Connected As Long
         End Class
 
         ' Ports are shared by every control in the process, as a machine's ports are.
         Private Shared ReadOnly UsedPorts As New HashSet(Of Integer)
         Private Shared MicSamples() As Short
+        Private FarSamples() As Short = New Short() {}
 
         Private ReadOnly Watch As Stopwatch = Stopwatch.StartNew()
         Private WithEvents PlayTimer As New Timer With {.Interval = 100}
@@ -110,6 +114,9 @@ Namespace AxVAXSIPUSERAGENTOCXLib
                 MicSamples = New Short() {}
                 If Not String.IsNullOrEmpty(micFile) AndAlso File.Exists(micFile) Then ReadWave(micFile, MicSamples)
             End If
+            Dim farFile As String = Environment.GetEnvironmentVariable("VOICETALK_FAR_WAV")
+            FarSamples = New Short() {}
+            If Not String.IsNullOrEmpty(farFile) AndAlso File.Exists(farFile) Then ReadWave(farFile, FarSamples)
             IsInitialized = True
             PlayTimer.Start()
             Return True
@@ -196,6 +203,7 @@ Namespace AxVAXSIPUSERAGENTOCXLib
             Lines(lineNo).IsBusy = True
             Lines(lineNo).RemoteUri = remote
             Lines(lineNo).Clock = Now8k()
+            Lines(lineNo).Connected = Lines(lineNo).Clock
         End Sub
 
         Public Function Disconnect(ByVal lineNo As Integer) As Boolean
@@ -320,12 +328,13 @@ Namespace AxVAXSIPUSERAGENTOCXLib
             MicMuted = mute
         End Sub
 
-        ''' <summary>Level 0 to 100 of what the speaker plays now: the files played with Listen on.</summary>
+        ''' <summary>Level 0 to 100 of what the speaker plays now: the far ends of the calls and the files played with Listen on.</summary>
         Public Function GetSpkSoundLevel() As Integer
             If SpkMuted Then Return 0
             Dim loudest As Integer = 0
             For i As Integer = 0 To Lines.Length - 1
                 If IsWaveFilePlaying(i) AndAlso Lines(i).Listen Then loudest = Math.Max(loudest, Peak(Lines(i).PlayData, Lines(i).PlayPos))
+                If IsLineBusy(i) AndAlso FarSamples.Length > 0 Then loudest = Math.Max(loudest, Peak(FarSamples, FarAt(Lines(i), Now8k())))
             Next
             Return Math.Min(100, (loudest * 100 \ 32768) * SpkVolume \ 255)
         End Function
@@ -344,6 +353,11 @@ Namespace AxVAXSIPUSERAGENTOCXLib
             Return result
         End Function
 
+        ''' <summary>Where the far end's file is at the given time of a call.</summary>
+        Private Function FarAt(ByVal line As LineState, ByVal time As Long) As Integer
+            Return CInt((time - line.Connected) Mod FarSamples.Length)
+        End Function
+
         Private Function MicGain() As Integer
             Return (100 * MicVolume \ 255) * If(MicBoost, 2, 1)
         End Function
@@ -353,8 +367,8 @@ Namespace AxVAXSIPUSERAGENTOCXLib
         End Function
 
         ''' <summary>
-        ''' Brings a busy line up to now: the input device's samples and the file playing into the
-        ''' line are mixed, and collected while the line records.
+        ''' Brings a busy line up to now: the input device's samples, the far end's and the file
+        ''' playing into the line are mixed, and collected while the line records.
         ''' </summary>
         Private Sub Advance(ByVal lineNo As Integer)
             Dim line As LineState = Lines(lineNo)
@@ -366,6 +380,7 @@ Namespace AxVAXSIPUSERAGENTOCXLib
             While line.Clock < target
                 Dim sample As Integer = 0
                 If Not MicMuted AndAlso MicSamples.Length > 0 Then sample = CInt(MicSamples(CInt(line.Clock Mod MicSamples.Length))) * MicGain() \ 100
+                If FarSamples.Length > 0 Then sample += FarSamples(FarAt(line, line.Clock))
                 If line.Playing Then
                     If line.PlayPos < line.PlayData.Length Then
                         sample += line.PlayData(line.PlayPos)

@@ -41,6 +41,9 @@ Public Class PlaybackTests
         Assert.Equal("playing", Common.ListViewLineStatus.Items(0).SubItems(1).Text)
         Assert.Equal("free", Common.ListViewLineStatus.Items(1).SubItems(1).Text)
         Assert.Equal("playing", Common.ListViewLineStatus.Items(2).SubItems(1).Text)
+        playback.LoadWavFile(Path.Combine(ProjectFolder, "first.wav"))
+        Pump(1200)
+        Assert.True(CType(playback.Controls.Find("hsbTimeScroll", True)(0), HScrollBar).Value > 0)
         playback.BtnPlayStop.PerformClick()
         Engine.TimerTickTick()
         Assert.Equal("busy", Common.ListViewLineStatus.Items(0).SubItems(1).Text)
@@ -90,6 +93,53 @@ Public Class PlaybackTests
         scroll.Value = 48000
         GetType(ScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(scroll, {New ScrollEventArgs(ScrollEventType.ThumbPosition, 48000)})
         Assert.Equal("6.00s", playback.Lbl1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TheFarEndIsHeardDrawnByTheAnalyserAndRecorded()
+        Dim tone() As Short = WriteToneWave(Path.Combine(ProjectFolder, "far.wav"), 250, 0.3)
+        SignOutEngine()
+        Environment.SetEnvironmentVariable("VOICETALK_FAR_WAV", Path.Combine(ProjectFolder, "far.wav"))
+        Try
+            SignInEngine()
+        Finally
+            Environment.SetEnvironmentVariable("VOICETALK_FAR_WAV", Nothing)
+        End Try
+        Engine.Dial(0, "101", Common.ListStatusLog)
+        Engine.StartRecord(0, True)
+        window.SpeechAnaliserMenu.PerformClick()
+        window.ProgressTimer.Start()
+        Pump(800)
+        window.ProgressTimer.Stop()
+        Assert.True(window.StatSpkProgBar.Value > 0)
+        Dim analyser As frmTalkVoiceAnalysisServer = VoiceTalk.My.MyProject.Forms.frmTalkVoiceAnalysisServer
+        Dim drawn As ArrayList = CType(GetType(frmTalkVoiceAnalysisServer).GetField("maSamples", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(analyser), ArrayList)
+        Assert.Contains(drawn.Cast(Of Integer)(), Function(level) level > 0)
+        Engine.StartRecord(0, False)
+        Engine.SaveRecording(0, "farline1")
+        Assert.True(FindTone(ReadWaveSamples(Path.Combine(ProjectFolder, "farline1.wav")), tone, tone.Length) >= 0)
+
+        analyser.Close()
+        window.SpeechAnaliserMenu.PerformClick()
+        Assert.True(VoiceTalk.My.MyProject.Forms.frmTalkVoiceAnalysisServer.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub ARecordingOfLineNineIsListedUnderLineNine()
+        RecordingsListForPlayback.Rows.Add(2, 8, "ninth")
+        playback.cmbLine.SelectedIndex = 8
+        Assert.Equal("ninth", playback.cmbRecordingsList.Text)
+    End Sub
+
+    <Fact>
+    Public Sub LoadingAnotherRecordingClearsTheSelection()
+        playback.LoadWavFile(Path.Combine(ProjectFolder, "first.wav"))
+        Dim mouse = Sub(name As String, x As Integer) GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(playback, {New MouseEventArgs(MouseButtons.Left, 1, x, 200, 0)})
+        mouse("OnMouseDown", 100)
+        mouse("OnMouseUp", 200)
+        Assert.True(playback.lAreaSelectionNotification.Visible)
+        playback.LoadWavFile(Path.Combine(ProjectFolder, "second.wav"))
+        Assert.False(playback.lAreaSelectionNotification.Visible)
     End Sub
 
     <Fact>
