@@ -170,15 +170,18 @@ Public Class TutorialRoleplay
 
             LaunchMDIChild(StatusLog, VoiceTalkMDI, False)
             LaunchMDIChild(CallLog, VoiceTalkMDI, False)
-            VoiceTalkMDI.chkSessionStatus.Checked = False
-            VoiceTalkMDI.chkLineStatus.Checked = False
+            VoiceTalkMDI.chkSessionStatus.Checked = True
+            VoiceTalkMDI.chkLineStatus.Checked = True
         End If
 
     End Sub
 #Region "recording"
 
     Private Sub startRecording(ByVal sender As Object)
-
+        ' Each open roleplay records its chosen phone's line, as its Record button does.
+        For Each Child As Form In VoiceTalkMDI.MdiChildren
+            If TypeOf Child Is frmRoleplaySetup Then CType(Child, frmRoleplaySetup).CheckkStartRecording.Checked = True
+        Next
     End Sub
 
 #End Region

@@ -24,15 +24,18 @@ Partial Public Class frmRoleplaySetup
     End Function
 
     ''' <summary>
-    ''' A trainee's box chooses the phone whose line is recorded; Call places the ticked boxes' calls
-    ''' and End ends them, so the box itself places no call.
+    ''' Ticking a trainee's box rings that phone (line n-1, number 100+n) and chooses it as the phone
+    ''' whose line is recorded; unticking leaves the hang-up to End, which unticks the box itself.
     ''' </summary>
     Private Sub chkUser_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkUser1.CheckedChanged, chkUser2.CheckedChanged, _
             chkUser3.CheckedChanged, chkUser4.CheckedChanged, chkUser5.CheckedChanged, chkUser6.CheckedChanged, chkUser7.CheckedChanged, _
             chkUser8.CheckedChanged, chkUser9.CheckedChanged, chkUser10.CheckedChanged, chkUser11.CheckedChanged, chkUser12.CheckedChanged, _
             chkUser13.CheckedChanged, chkUser14.CheckedChanged, chkUser15.CheckedChanged, chkUser16.CheckedChanged
-        If sender.Checked And Not isRecording Then
-            recordingPhoneNo = CInt(sender.Name.Substring("chkUser".Length)) - 1
+        If Not sender.Checked Then Exit Sub
+        Dim PhoneNo As Integer = CInt(sender.Name.Substring("chkUser".Length))
+        Dial(PhoneNo - 1, (100 + PhoneNo).ToString(), ListStatusLog)
+        If Not isRecording Then
+            recordingPhoneNo = PhoneNo - 1
             ProgressTimer.Start()
             timCounter.Start()
         End If

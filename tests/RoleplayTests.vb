@@ -46,23 +46,25 @@ Public Class RoleplayTests
         Assert.True(second.VaxSIPUserAgentOCX.IsLineOpen(TotalLines - 1))
 
         first.chkUser1.Checked = True
+        first.chkUser2.Checked = True
         first.chkInstructor.Checked = True
-        first.btnDialCall.PerformClick()
-        Assert.True(first.VaxSIPUserAgentOCX.IsLineBusy(0))
+        Assert.True(first.VaxSIPUserAgentOCX.IsLineBusy(0) AndAlso first.VaxSIPUserAgentOCX.IsLineBusy(1))
         Assert.True(first.VaxSIPUserAgentOCX.IsLineBusy(TotalLines - 1))
         Assert.False(Engine.VaxSIPUserAgentOCX.IsLineBusy(0))
-        Assert.False(second.VaxSIPUserAgentOCX.IsLineBusy(0))
+        Assert.False(second.VaxSIPUserAgentOCX.IsLineBusy(0) OrElse second.VaxSIPUserAgentOCX.IsLineBusy(1))
         Dim log As String = String.Join("|", Common.ListStatusLog.Items.Cast(Of Object)())
-        Assert.Contains("Line- 1: Dialing.", log)
+        Assert.Contains("Line- 2: Dialing.", log)
         Assert.Contains("Line- " & TotalLines & ": Dialing.", log)
+        first.TimerTickTick()
+        Assert.Equal("busy", Common.ListViewLineStatus.Items(1).SubItems(1).Text)
 
-        first.btnHangUpCall.PerformClick()
-        Assert.False(first.VaxSIPUserAgentOCX.IsLineBusy(0))
+        Dim seen As List(Of String) = AnswerDialogs(Sub() first.btnHangUpCall.PerformClick())
+        Assert.Empty(seen)
+        Assert.False(first.VaxSIPUserAgentOCX.IsLineBusy(0) OrElse first.VaxSIPUserAgentOCX.IsLineBusy(1))
         Assert.False(first.VaxSIPUserAgentOCX.IsLineBusy(TotalLines - 1))
-        Assert.False(first.chkInstructor.Checked)
+        Assert.False(first.chkUser1.Checked OrElse first.chkUser2.Checked OrElse first.chkInstructor.Checked)
 
         second.chkUser2.Checked = True
-        second.btnDialCall.PerformClick()
         Dim secondControl As AxVAXSIPUSERAGENTOCXLib.AxVaxSIPUserAgentOCX = second.VaxSIPUserAgentOCX
         second.Close()
         Assert.False(secondControl.IsLineBusy(1))
@@ -75,9 +77,8 @@ Public Class RoleplayTests
         Dim roleplay As frmRoleplaySetup = Roleplays()(0)
         Dim tone() As Short = WriteToneWave(Path.Combine(ProjectFolder, "voice.wav"), 350, 0.3)
         roleplay.chkUser3.Checked = True
-        roleplay.btnDialCall.PerformClick()
         roleplay.VaxSIPUserAgentOCX.PlayWaveOpen(2, Path.Combine(ProjectFolder, "voice.wav"))
-        roleplay.btnRecord.PerformClick()
+        Assert.Empty(AnswerDialogs(Sub() roleplay.btnRecord.PerformClick()))
         roleplay.VaxSIPUserAgentOCX.PlayWaveStart(2, False)
         Pump(1200)
         roleplay.btnRecord.PerformClick()
@@ -87,6 +88,34 @@ Public Class RoleplayTests
         Dim recording() As Short = ReadWaveSamples(Path.Combine(ProjectFolder, "roleplay-phone3.wav"))
         Assert.True(FindTone(recording, tone, tone.Length) >= 0)
         Assert.Equal(2, CInt(RecordingsListForPlayback.Rows(0)("LineNo")))
+    End Sub
+
+    <Fact>
+    Public Sub TheWizardShowsTheLogsAndStartsEveryRoleplayRecordingAtStepSix()
+        window.RoleplaySetupWizardToolStripMenuItem.PerformClick()
+        Dim wizard As TutorialRoleplay = window.MdiChildren.OfType(Of TutorialRoleplay)().Single()
+        AnswerDialogs(Sub()
+                          For StepNo As Integer = 1 To 5
+                              wizard.btnNext.PerformClick()
+                          Next
+                      End Sub,
+                      Sub(dialog, text)
+                          Dim chooser As RoleplayNo = TryCast(dialog, RoleplayNo)
+                          If chooser Is Nothing Then
+                              Press(dialog, "Yes")
+                          Else
+                              chooser.cmbCount.Text = "2"
+                              chooser.btnStart.PerformClick()
+                          End If
+                      End Sub)
+        Assert.True(window.chkSessionStatus.Checked AndAlso VoiceTalk.My.MyProject.Forms.StatusLog.Visible)
+        Assert.True(window.chkLineStatus.Checked AndAlso VoiceTalk.My.MyProject.Forms.CallLog.Visible)
+        For Each roleplay As frmRoleplaySetup In Roleplays()
+            roleplay.chkUser1.Checked = True
+        Next
+        Assert.Empty(AnswerDialogs(Sub() wizard.btnNext.PerformClick()))
+        Assert.Equal({"Stop", "Stop"}, Roleplays().Select(Function(roleplay) roleplay.btnRecord.Text).ToArray())
+        wizard.Close()
     End Sub
 
     <Fact>
