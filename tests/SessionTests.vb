@@ -65,6 +65,20 @@ Public Class SessionTests
     End Sub
 
     <Fact>
+    Public Sub OptionsChangesThePasswordThatTheNextSignInTakes()
+        SignIn("trainer", "trainer", New List(Of String))
+        AnswerDialogs(Sub() window.ChangePasswordMenu.PerformClick(),
+                      Sub(dialog, text)
+                          dialog.Controls.OfType(Of TextBox)().Single().Text = "renewed"
+                          Press(dialog, "OK")
+                      End Sub)
+        window.SignOutMenu.PerformClick()
+        LoadIniParams()
+        SignIn("trainer", "renewed", New List(Of String))
+        Assert.True(LoggedOn)
+    End Sub
+
+    <Fact>
     Public Sub AWrongPasswordStartsNothing()
         Dim seen As New List(Of String)
         SignIn("trainer", "wrong", seen)
