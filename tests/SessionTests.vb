@@ -67,6 +67,7 @@ Public Class SessionTests
     <Fact>
     Public Sub OptionsChangesThePasswordThatTheNextSignInTakes()
         SignIn("trainer", "trainer", New List(Of String))
+        Assert.True(window.OptionsMenu.Enabled)
         AnswerDialogs(Sub() window.ChangePasswordMenu.PerformClick(),
                       Sub(dialog, text)
                           dialog.Controls.OfType(Of TextBox)().Single().Text = "renewed"
