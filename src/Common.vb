@@ -526,7 +526,7 @@ Public Class Common
     Public Shared Function LaunchMDIChild(ByRef Childform As Form, ByRef ParentMDI As Form, ByVal AsDialog As Boolean)
         Try
 
-            Childform.Text = productName & " - " & Childform.Text
+            If Not Childform.Text.StartsWith(productName & " - ") Then Childform.Text = productName & " - " & Childform.Text
             Childform.StartPosition = FormStartPosition.CenterParent
             If AsDialog = True Then
                 Childform.ShowDialog()
@@ -592,7 +592,7 @@ Public Class Common
         Dim objStreamWriter As New IO.StreamWriter(objStream)
         Dim strErrorLevel As String = String.Empty
         Dim strErrorDetails As String = strError
-        Dim strTimeStamp As String = DateTime.Now.ToString("dd/MM/yy hh:mm:ss")
+        Dim strTimeStamp As String = DateTime.Now.ToString("dd/MM/yy HH:mm:ss")
         objStreamWriter.WriteLine("Error Level   : " & strErrorLevel)
         objStreamWriter.WriteLine("Error         : " & strErrorDetails)
         objStreamWriter.WriteLine("Time Stamp    : " & strTimeStamp)

@@ -29,7 +29,7 @@ Public Class frmAdminLogin
 
     Private Function ValidateForm()
         Try
-            If txtUN.Text Is String.Empty Then
+            If txtUN.Text = String.Empty Then
                 MsgBox("User Name Cannot Be Empty", MsgBoxStyle.Critical, "VoiceTalk Admin - Login")
                 Return False
             End If

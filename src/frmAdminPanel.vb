@@ -98,7 +98,7 @@ Public Class frmAdminPanel
             Dim objIniFile As New IniReader(iniFilePath & "\admin.ini")
             ' The logo is copied only when the chosen file is not already the one in the startup
             ' folder, so an unchanged logo is left alone. On load imgPath points into that folder.
-            If imgPath <> Application.StartupPath & "\" & imgName Then
+            If String.Compare(imgPath, Application.StartupPath & "\" & imgName, True) <> 0 Then
                 ' File.Copy without overwrite throws if the target exists, so any older file with
                 ' the same name is removed first.
                 If File.Exists(Application.StartupPath & "\" & imgName) Then

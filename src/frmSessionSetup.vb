@@ -125,9 +125,8 @@ Partial Public Class frmSessionSetup
     End Sub
 
     ''' <summary>
-    ''' Points the shared list references at the controls on the status and call log forms. Columns
-    ''' are added on every call, so a second call would duplicate them. The widths add up to 215
-    ''' pixels.
+    ''' Points the shared list references at the controls on the status and call log forms. The
+    ''' columns are added only while the shared call log has none. The widths add up to 215 pixels.
     ''' </summary>
     Private Sub initLogs()
         Try
@@ -135,14 +134,16 @@ Partial Public Class frmSessionSetup
             Common.ListStatusLog = StatusLog.ListStatusLog
             ListViewLineStatus = CallLog.ListViewLineStatus1
             pbCalling = pbCalling1
-            'Specify the first column header in the ListView Dialog by name "#"
-            ListViewLineStatus.Columns.Add("#", 25)
-            'Specify the second column header in the ListView Dialog by name "Status"
-            ListViewLineStatus.Columns.Add("Status", 55)
-            'Specify the third column header in the ListView Dialog by name "Outbound"
-            ListViewLineStatus.Columns.Add("Outbound", 70)
-            'Specify the fourth column header in the ListView Dialog by name "Inbound"
-            ListViewLineStatus.Columns.Add("Inbound", 65)
+            If ListViewLineStatus.Columns.Count = 0 Then
+                'Specify the first column header in the ListView Dialog by name "#"
+                ListViewLineStatus.Columns.Add("#", 25)
+                'Specify the second column header in the ListView Dialog by name "Status"
+                ListViewLineStatus.Columns.Add("Status", 55)
+                'Specify the third column header in the ListView Dialog by name "Outbound"
+                ListViewLineStatus.Columns.Add("Outbound", 70)
+                'Specify the fourth column header in the ListView Dialog by name "Inbound"
+                ListViewLineStatus.Columns.Add("Inbound", 65)
+            End If
         Catch ex As Exception
             LoggerTech("Internal Error" & vbCrLf & vbCrLf & _
                 "Error Message : " & ex.ToString() & vbCrLf & vbCrLf & _
@@ -211,8 +212,11 @@ Partial Public Class frmSessionSetup
                 Exit Function
             End If
 
+            ' A failed open or registration uninitialises the user agent again, so the next sign-in
+            ' starts afresh.
             bRet = MainForm.OpenLines(strLocaIP, Int(TotalLines))
             If bRet = False Then
+                MainForm.VaxSIPUserAgentOCX.UnInitialize()
                 Exit Function
             End If
 
@@ -222,6 +226,7 @@ Partial Public Class frmSessionSetup
                 bRet = MainForm.VaxSIPUserAgentOCX.RegisterToProxy(3600)
                 If bRet = False Then
                     MainForm.ErrorMessages()
+                    MainForm.VaxSIPUserAgentOCX.UnInitialize()
                     Exit Function
                 Else
                     MainForm.AddToStatusLog("Registering to SIP Proxy.", ListStatusLog)

@@ -91,6 +91,24 @@ Public Class SessionTests
     End Sub
 
     <Fact>
+    Public Sub ASessionWhoseLinesCannotOpenLeavesTheEngineSignedOff()
+        SignIn("trainer", "trainer", New List(Of String))
+        ' Another softphone holds the RTP ports above the first one.
+        Using other As New AxVAXSIPUSERAGENTOCXLib.AxVaxSIPUserAgentOCX()
+            Assert.True(other.Initialize(False, "127.0.0.1", 5999, "other <sip:other@localhost>", "", "localhost", "other", "", True, 1100))
+            For LineNo As Integer = 0 To 1099
+                other.OpenLine(LineNo, False, "127.0.0.1", 7002 + 2 * LineNo)
+            Next
+            Dim seen As List(Of String) = AnswerDialogs(Sub() window.LaunchSession(Nothing, True))
+            Assert.Contains("Unable to open RTP communication port.", seen)
+        End Using
+        Assert.False(LoggedOnToSIP)
+        ' The user agent was uninitialised again: it neither keeps a line open nor registers.
+        Assert.False(Engine.VaxSIPUserAgentOCX.IsLineOpen(0))
+        Assert.False(Engine.VaxSIPUserAgentOCX.RegisterToProxy(3600))
+    End Sub
+
+    <Fact>
     Public Sub DiallingWhileSignedOffFails()
         Common.ListStatusLog = New ListBox()
         Assert.False(Engine.Dial(0, "101", Common.ListStatusLog))
