@@ -42,7 +42,7 @@ Public Class VTDSP
             ' Unless the count is an exact power of two, Data is zero-padded in place to
             ' 2^(rounded log2 + 1) entries: 5 samples pad to 8, 6 samples to 16. With no samples
             ' TwoPowered returns an empty list, the Item(0) lookup throws inside the Try and FFT
-            ' keeps its old value.
+            ' is left empty.
             Dim lTwoPowered As ArrayList = TwoPowered(Me.maData.Count)
             Dim lIsExactTwoPowered As Boolean = Convert.ToBoolean(lTwoPowered.Item(0))
             Dim liPower As Integer = Convert.ToInt32(lTwoPowered.Item(1))
@@ -66,7 +66,7 @@ Public Class VTDSP
                 oFourier.BuildSpectrum()
                 Me.maFFT = oFourier.Spectrum
         Catch ex As Exception
-
+            Me.maFFT = New ArrayList
         End Try
     End Sub
 
@@ -92,22 +92,22 @@ Public Class VTDSP
         Dim lar As New ArrayList
         Dim larFFT As New ArrayList
         Dim lFundamentalFrequency As Double
+        Me.maFundamentalFrequencies.Clear()
         If Me.maFFT.Count > 0 Then
             Try
                 larFFT = Me.maFFT.Clone
-                ' Bin 0 is never picked. Values go through Convert.ToInt32 before comparing, so
-                ' fractional differences are lost, and ties keep the lower index. Results are
-                ' appended, so repeated calls accumulate.
+                ' Bin 0 is never picked, and ties keep the lower index. Each call replaces the
+                ' results of the one before.
                 For m As Integer = 1 To iNoOfFrequencies
                     lFundamentalFrequency = 1
                     For n As Integer = 1 To larFFT.Count - 1
-                        If Convert.ToInt32(larFFT.Item(lFundamentalFrequency)) < Convert.ToInt32(larFFT.Item(n)) Then
+                        If Convert.ToDouble(larFFT.Item(lFundamentalFrequency)) < Convert.ToDouble(larFFT.Item(n)) Then
                             lFundamentalFrequency = n
                         End If
                     Next
-                    ' Removing the winner shifts later bins down one place, so later rounds report
-                    ' positions in the shortened list.
-                    larFFT.RemoveAt(lFundamentalFrequency)
+                    ' The winner's level is dropped to the lowest, so later rounds pass it over and
+                    ' every bin keeps its position.
+                    larFFT.Item(lFundamentalFrequency) = Double.NegativeInfinity
                     Me.maFundamentalFrequencies.Add(lFundamentalFrequency)
                 Next
             Catch ex As Exception
@@ -115,14 +115,15 @@ Public Class VTDSP
             End Try
         End If
     End Sub
-    Public Sub GetPitches()
+    Public Sub GetPitches(ByVal iSamplingRate As Integer)
         If Me.maFundamentalFrequencies.Count > 0 Then
             Dim lObject As Object
             Me.maPitches.Clear()
             For Each lObject In Me.maFundamentalFrequencies
-                ' Each value is treated as a frequency in hertz: 69 + 12 * log2(f / 440), with
-                ' 0.30103 as log10(2). 440 gives 69 and 880 gives 81.
-                Me.maPitches.Add(69 + 12 * Math.Log10(Convert.ToDouble(lObject) / 440) / 0.30103)
+                ' Each bin is turned into hertz, f = bin * rate / (2 * FFT.Count), since the FFT
+                ' holds the lower half of the transform's bins. Then 69 + 12 * log2(f / 440), with
+                ' 0.30103 as log10(2). 440 Hz gives 69 and 880 Hz gives 81.
+                Me.maPitches.Add(69 + 12 * Math.Log10(Convert.ToDouble(lObject) * iSamplingRate / (2 * Me.maFFT.Count) / 440) / 0.30103)
             Next
         End If
     End Sub

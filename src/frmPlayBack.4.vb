@@ -125,58 +125,59 @@ Partial Public Class frmPlayBack
         If File.Exists(mstrSessionVoiceFileName) = False Then Return False
 
         Dim aWAVfileInfo As New FileInfo(mstrSessionVoiceFileName)
-        Dim fsWAVfileStream As FileStream = aWAVfileInfo.OpenRead()
-        Dim aFileLength As Long = fsWAVfileStream.Length
+        Using fsWAVfileStream As FileStream = aWAVfileInfo.OpenRead()
+            Dim aFileLength As Long = fsWAVfileStream.Length
 
-        If aFileLength < 44 Then
-            'Guard Case Basic WAV Header is 44 bytes.
-            'There is something wrong with the WAV file in this case.
-            Return False
-        End If
+            If aFileLength < 44 Then
+                'Guard Case Basic WAV Header is 44 bytes.
+                'There is something wrong with the WAV file in this case.
+                Return False
+            End If
 
-        'Read the 44 Byte header from the WAV file
-        Dim aDataArray(43) As Byte
-
-        Try
-            fsWAVfileStream.Read(aDataArray, 0, 44)
-            myHeader = aDataArray
-            'WAV file header has 3 sections: RIFF header / WAVE header / Audio header
-            'Audio header
-            myFormat = BitConverter.ToInt16(aDataArray, 20) 'Audio format usually 1 for PCM
-            myChannels = BitConverter.ToInt16(aDataArray, 22) '22 - Number of channels 1 - Monno / 2 - Stereo
-            mySampleRate = BitConverter.ToInt32(aDataArray, 24) '24 - Sample Rate 32bit - 44100 / 16bit - 16000
-            myByteRate = BitConverter.ToInt32(aDataArray, 28) '28 - Byte Rate AudioFormat * NumChannels * SampleRate * BitsPerSample / 8
-            myBlockAlign = BitConverter.ToInt16(aDataArray, 32) '32 - Block align NumChannels * BitsPerSample/8
-            myBitsPerSample = BitConverter.ToInt16(aDataArray, 34) '34 - Bits Per Sample 8bits 45 - 16bits
-            'The size of the Audio data in Bytes. Size varies depending on recorded seconds.
-            myDataSize = CInt(aFileLength - 100)
-        Catch ex As Exception
-            Return False 'something went wrong with the WAV file. Returns a False value.
-        End Try
-
-        ' Files of 100 bytes or less leave no audio to read.
-        If myDataSize <= 0 Then Return False
-        ' A VB array bound is the upper index, so this buffer holds myDataSize + 1 bytes and its
-        ' last byte stays zero.
-        Dim aDataArray1(myDataSize) As Byte
-
-        Try
-            'read the actual voice recordings from this file. Always stated after the 43rd Byte from the beginning of the file.
-            fsWAVfileStream.Read(aDataArray1, 0, myDataSize)
+            'Read the 44 Byte header from the WAV file
+            Dim aDataArray(43) As Byte
 
             Try
-                ' myData is Nothing on the first read, so Clear throws; the inner Try swallows
-                ' that and lets the new data still be stored.
-                Array.Clear(myData, 0, myData.Length)
-            Catch
+                fsWAVfileStream.Read(aDataArray, 0, 44)
+                myHeader = aDataArray
+                'WAV file header has 3 sections: RIFF header / WAVE header / Audio header
+                'Audio header
+                myFormat = BitConverter.ToInt16(aDataArray, 20) 'Audio format usually 1 for PCM
+                myChannels = BitConverter.ToInt16(aDataArray, 22) '22 - Number of channels 1 - Monno / 2 - Stereo
+                mySampleRate = BitConverter.ToInt32(aDataArray, 24) '24 - Sample Rate 32bit - 44100 / 16bit - 16000
+                myByteRate = BitConverter.ToInt32(aDataArray, 28) '28 - Byte Rate AudioFormat * NumChannels * SampleRate * BitsPerSample / 8
+                myBlockAlign = BitConverter.ToInt16(aDataArray, 32) '32 - Block align NumChannels * BitsPerSample/8
+                myBitsPerSample = BitConverter.ToInt16(aDataArray, 34) '34 - Bits Per Sample 8bits 45 - 16bits
+                'The size of the Audio data in Bytes: all that follows the 44 byte header.
+                myDataSize = CInt(aFileLength - 44)
+            Catch ex As Exception
+                Return False 'something went wrong with the WAV file. Returns a False value.
             End Try
 
-            myData = aDataArray1.Clone()
-        Catch ex As Exception
-            Return False
-        End Try
+            ' A file of no more than its header leaves no audio to read.
+            If myDataSize <= 0 Then Return False
+            ' A VB array bound is the upper index, so this buffer holds myDataSize + 1 bytes and its
+            ' last byte stays zero.
+            Dim aDataArray1(myDataSize) As Byte
 
-        Return True
+            Try
+                'read the actual voice recordings from this file. Always stated after the 43rd Byte from the beginning of the file.
+                fsWAVfileStream.Read(aDataArray1, 0, myDataSize)
+
+                Try
+                    ' myData is Nothing on the first read, so Clear throws; the inner Try swallows
+                    ' that and lets the new data still be stored.
+                    Array.Clear(myData, 0, myData.Length)
+                Catch
+                End Try
+
+                myData = aDataArray1.Clone()
+            Catch ex As Exception
+                Return False
+            End Try
+
+            Return True
+        End Using
     End Function
     Private Sub btnViewSpectrum_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnViewSpectrum.Click
         Try

@@ -282,7 +282,6 @@ Partial Public Class frmPlayBack
 
     Private Sub bSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bSave.Click
         If Not mbVoiceOpen Then Exit Sub
-        sfdWav.Filter = "Wave files (*.wav)|*.wav"
         If sfdWav.ShowDialog() <> DialogResult.OK Then Exit Sub
         WriteWave(sfdWav.FileName, SelectedSamples())
     End Sub

@@ -816,7 +816,7 @@ Partial Class frmPlayBack
         'sfdWav
         '
         Me.sfdWav.CreatePrompt = True
-        Me.sfdWav.Filter = """Wav files (*.wav)|*.wav"""
+        Me.sfdWav.Filter = "Wav files (*.wav)|*.wav"
         Me.sfdWav.RestoreDirectory = True
         Me.sfdWav.SupportMultiDottedExtensions = True
         '

@@ -126,12 +126,13 @@ Partial Public Class frmRoleplaySetup
             ' use this form's list.
             Common.ListStatusLog = StatusLog.ListStatusLog
             ListViewLineStatus = CallLog.ListViewLineStatus1
-            ' Columns are appended, not replaced, so every run of initLogs adds four more to the
-            ' shared call log list.
-            ListViewLineStatus.Columns.Add("#", 25)
-            ListViewLineStatus.Columns.Add("Status", 55)
-            ListViewLineStatus.Columns.Add("Outbound", 70)
-            ListViewLineStatus.Columns.Add("Inbound", 65)
+            ' The columns are added only while the shared call log list has none.
+            If ListViewLineStatus.Columns.Count = 0 Then
+                ListViewLineStatus.Columns.Add("#", 25)
+                ListViewLineStatus.Columns.Add("Status", 55)
+                ListViewLineStatus.Columns.Add("Outbound", 70)
+                ListViewLineStatus.Columns.Add("Inbound", 65)
+            End If
         Catch objException As System.Exception
             LoggerTech( _
              "Internal Error" & vbNewLine & vbNewLine & _

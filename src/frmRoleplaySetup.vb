@@ -53,16 +53,15 @@ Partial Public Class frmRoleplaySetup
         Try
             Dim lineNo As Integer
             ' Only the session whose SessionNo equals getRoleplayCount - 1 (the most recently
-            ' opened one) runs the teardown below; any other session returns here and leaves the
-            ' shared counters and lines untouched.
-            If SessionNo <> getRoleplayCount - 1 Then
-                Return
+            ' opened one) lowers the shared counters; any other session leaves them untouched.
+            ' Every session hangs up its lines and is disposed.
+            If SessionNo = getRoleplayCount - 1 Then
+                ' The shared counters are decremented before the hang-ups, so they are already
+                ' lowered even if a later step throws.
+                SIPNo = SIPNo - 1 ' As we have one less connection
+                getRoleplayCount = getRoleplayCount - 1
+                NoRoleplay = NoRoleplay - 1
             End If
-            ' The shared counters are decremented before the hang-ups, so they are already lowered
-            ' even if a later step throws.
-            SIPNo = SIPNo - 1 ' As we have one less connection
-            getRoleplayCount = getRoleplayCount - 1
-            NoRoleplay = NoRoleplay - 1
             Try
                 For lineNo = 0 To 15
                     ' Each HangUp has its own Try so that an error on one line still lets the loop

@@ -119,15 +119,14 @@ Public Class frmTalkVoiceAnalysisServer
     End Sub
 
     ''' <summary>
-    ''' Samples are never removed from the list. miOffset only skips the oldest ones, so that just
-    ''' the last miXMax values are drawn. For example, 1000 samples with miXMax 761 give offset 239,
-    ''' and indexes 239 to 999 are drawn.
+    ''' Only the last miXMax samples are kept, and those are the ones drawn. For example, with
+    ''' miXMax 761 the 762nd sample pushes out the oldest one.
     ''' </summary>
     Public Sub AddToBuffer(ByVal iSpkVal As Integer)
         maSamples.Add(iSpkVal)
 
         If maSamples.Count > miXMax Then
-            miOffset = maSamples.Count - miXMax
+            maSamples.RemoveRange(0, maSamples.Count - miXMax)
         Else
             miOffset = 0
         End If
@@ -209,8 +208,8 @@ Public Class frmTalkVoiceAnalysisServer
 
                         End If
 
-                        g.DrawLine(New Pen(Color.Cyan, 1.0F), pFirstTop, pNextTop)
-                        g.DrawLine(New Pen(Color.Cyan, 1.0F), pFirstBottom, pNextBottom)
+                        g.DrawLine(Pens.Cyan, pFirstTop, pNextTop)
+                        g.DrawLine(Pens.Cyan, pFirstBottom, pNextBottom)
 
 
 

@@ -115,6 +115,11 @@ Public Class PlaybackTests
         Dim analyser As frmTalkVoiceAnalysisServer = VoiceTalk.My.MyProject.Forms.frmTalkVoiceAnalysisServer
         Dim drawn As ArrayList = CType(GetType(frmTalkVoiceAnalysisServer).GetField("maSamples", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(analyser), ArrayList)
         Assert.Contains(drawn.Cast(Of Integer)(), Function(level) level > 0)
+        For Sample As Integer = 0 To analyser.Width
+            analyser.AddToBuffer(Sample)
+        Next
+        Assert.Equal(analyser.Width, drawn.Count)
+        Assert.Equal(analyser.Width, CInt(drawn(drawn.Count - 1)))
         Engine.StartRecord(0, False)
         Engine.SaveRecording(0, "farline1")
         Assert.True(FindTone(ReadWaveSamples(Path.Combine(ProjectFolder, "farline1.wav")), tone, tone.Length) >= 0)
@@ -143,6 +148,21 @@ Public Class PlaybackTests
     End Sub
 
     <Fact>
+    Public Sub SaveStoresTheSignalAsAWaveFile()
+        playback.LoadWavFile(Path.Combine(ProjectFolder, "second.wav"))
+        AnswerDialogs(Sub() CType(playback.Controls.Find("bSave", True)(0), Button).PerformClick(),
+                      Sub(dialog, text)
+                          If text <> "Save As" Then
+                              Press(dialog, "OK")
+                              Exit Sub
+                          End If
+                          dialog.Controls.OfType(Of ComboBox)().Single(Function(box) box.Items.Count = 0).Text = "saved"
+                          Press(dialog, "Save")
+                      End Sub)
+        Assert.Equal(8000, ReadWaveSamples(Path.Combine(ProjectFolder, "saved.wav")).Length)
+    End Sub
+
+    <Fact>
     Public Sub AMissingOrShortFileIsRefusedWithAMessage()
         File.WriteAllBytes(Path.Combine(ProjectFolder, "short.wav"), New Byte(59) {})
         For Each name As String In {"missing.wav", "short.wav"}
@@ -151,6 +171,8 @@ Public Class PlaybackTests
             Assert.False(loaded)
             Assert.Contains(seen, Function(text) text.Contains(name))
         Next
+        ' The refused file is not held open: it can be written again at once.
+        File.WriteAllBytes(Path.Combine(ProjectFolder, "short.wav"), New Byte(59) {})
     End Sub
 
 End Class

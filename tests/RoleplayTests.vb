@@ -64,6 +64,14 @@ Public Class RoleplayTests
         Assert.False(first.VaxSIPUserAgentOCX.IsLineBusy(TotalLines - 1))
         Assert.False(first.chkUser1.Checked OrElse first.chkUser2.Checked OrElse first.chkInstructor.Checked)
 
+        ' The first roleplay is not the last opened: it still ends its calls and closes.
+        Dim firstControl As AxVAXSIPUSERAGENTOCXLib.AxVaxSIPUserAgentOCX = first.VaxSIPUserAgentOCX
+        first.chkUser1.Checked = True
+        first.Close()
+        Assert.True(first.IsDisposed)
+        Assert.False(firstControl.IsLineBusy(0))
+        Assert.Equal(2, NoRoleplay)
+
         second.chkUser2.Checked = True
         Dim secondControl As AxVAXSIPUSERAGENTOCXLib.AxVaxSIPUserAgentOCX = second.VaxSIPUserAgentOCX
         second.Close()

@@ -22,14 +22,17 @@ Public Class SignalTests
     End Sub
 
     <Fact>
-    Public Sub TheSpectrumOfAToneStrongestAtItsFrequency()
+    Public Sub TwoTonesAreFoundAtTheirBinsAndPitches()
         Dim dsp As New VTDSP
         For n As Integer = 0 To 1023
-            dsp.Data.Add(10000 * Math.Sin(2 * Math.PI * 500 * n / 8000))
+            dsp.Data.Add(8000 * Math.Sin(2 * Math.PI * 500 * n / 8000) + 4000 * Math.Sin(2 * Math.PI * 1500 * n / 8000))
         Next
         dsp.GetFFT()
-        dsp.GetFundamentalFrequencies(1)
-        Assert.Equal(64.0, Convert.ToDouble(dsp.FundamentalFrequencies(0)) * 8000 / 1024 / (500 / 64.0), 3)
+        dsp.GetFundamentalFrequencies(2)
+        Assert.Equal({64.0, 192.0}, dsp.FundamentalFrequencies.Cast(Of Object)().Select(Function(bin) Convert.ToDouble(bin)).ToArray())
+        dsp.GetPitches(8000)
+        Assert.Equal(69 + 12 * Math.Log(500 / 440.0, 2), CDbl(dsp.Pitches(0)), 2)
+        Assert.Equal(69 + 12 * Math.Log(1500 / 440.0, 2), CDbl(dsp.Pitches(1)), 2)
     End Sub
 
 End Class
