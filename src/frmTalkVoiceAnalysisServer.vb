@@ -41,12 +41,11 @@ Public Class frmTalkVoiceAnalysisServer
     Private miStartIndex As Integer
     Private miEndIndex As Integer
 
-    ' Samples offset. If miXStep = 1, then miOffset = miEndIndex - miXMax
-    ' If miXStep > 1, then miOffset = miEndIndex - (miXMax * miXStep).
-    ' However, miXStep should be always equal to 1 in this program
+    ' Samples offset. It stays 0, since the list keeps only the samples that are drawn.
+    ' miXStep should be always equal to 1 in this program
     Private miOffset As Integer
 
-    ' This ArrayList holds all samples read from the audio file
+    ' This ArrayList holds the last miXMax samples received
     Private maSamples As New ArrayList()
 
     Private g As Graphics
