@@ -54,4 +54,47 @@ Partial Class RecordVoice
     Public WithEvents BtnResetRecordingBuffer16 As System.Windows.Forms.Button
     Public WithEvents EditSaveFileName16 As System.Windows.Forms.TextBox
     Public WithEvents BtnSaveToWaveFile16 As System.Windows.Forms.Button
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Public WithEvents grp15 As System.Windows.Forms.GroupBox
+    Public WithEvents CheckkStartRecording15 As System.Windows.Forms.CheckBox
+    Public WithEvents BtnResetRecordingBuffer15 As System.Windows.Forms.Button
+    Public WithEvents EditSaveFileName15 As System.Windows.Forms.TextBox
+    Public WithEvents BtnSaveToWaveFile15 As System.Windows.Forms.Button
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Public WithEvents grp14 As System.Windows.Forms.GroupBox
+    Public WithEvents CheckkStartRecording14 As System.Windows.Forms.CheckBox
+    Public WithEvents BtnResetRecordingBuffer14 As System.Windows.Forms.Button
+    Public WithEvents EditSaveFileName14 As System.Windows.Forms.TextBox
+    Public WithEvents BtnSaveToWaveFile14 As System.Windows.Forms.Button
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Public WithEvents grp13 As System.Windows.Forms.GroupBox
+    Public WithEvents CheckkStartRecording13 As System.Windows.Forms.CheckBox
+    Public WithEvents BtnResetRecordingBuffer13 As System.Windows.Forms.Button
+    Public WithEvents EditSaveFileName13 As System.Windows.Forms.TextBox
+    Public WithEvents BtnSaveToWaveFile13 As System.Windows.Forms.Button
+    Public WithEvents Label11 As System.Windows.Forms.Label
+    Public WithEvents grp12 As System.Windows.Forms.GroupBox
+    Public WithEvents CheckkStartRecording12 As System.Windows.Forms.CheckBox
+    Public WithEvents BtnResetRecordingBuffer12 As System.Windows.Forms.Button
+    Public WithEvents EditSaveFileName12 As System.Windows.Forms.TextBox
+    Public WithEvents BtnSaveToWaveFile12 As System.Windows.Forms.Button
+    Public WithEvents Label12 As System.Windows.Forms.Label
+    Public WithEvents grp11 As System.Windows.Forms.GroupBox
+    Public WithEvents CheckkStartRecording11 As System.Windows.Forms.CheckBox
+    Public WithEvents BtnResetRecordingBuffer11 As System.Windows.Forms.Button
+    Public WithEvents EditSaveFileName11 As System.Windows.Forms.TextBox
+    Public WithEvents BtnSaveToWaveFile11 As System.Windows.Forms.Button
+    Public WithEvents Label13 As System.Windows.Forms.Label
+    Public WithEvents grp10 As System.Windows.Forms.GroupBox
+    Public WithEvents CheckkStartRecording10 As System.Windows.Forms.CheckBox
+    Public WithEvents BtnResetRecordingBuffer10 As System.Windows.Forms.Button
+    Public WithEvents EditSaveFileName10 As System.Windows.Forms.TextBox
+    Public WithEvents BtnSaveToWaveFile10 As System.Windows.Forms.Button
+    Public WithEvents Label14 As System.Windows.Forms.Label
+    Public WithEvents grp9 As System.Windows.Forms.GroupBox
+    Public WithEvents CheckkStartRecording9 As System.Windows.Forms.CheckBox
+    Public WithEvents BtnResetRecordingBuffer9 As System.Windows.Forms.Button
+    Public WithEvents EditSaveFileName9 As System.Windows.Forms.TextBox
+    Public WithEvents BtnSaveToWaveFile9 As System.Windows.Forms.Button
+    Public WithEvents Label15 As System.Windows.Forms.Label
 End Class

@@ -4,6 +4,59 @@ Imports VoiceTalk.Common
 Partial Public Class RecordVoice
     Inherits System.Windows.Forms.Form
 
+    '---------------------------------------------------------------------------------------------------------'
+    '---------------------------------DO NOT MODIFY ANYTHING BELOW--------------------------------------------'
+    '---------------------------------------------------------------------------------------------------------'
+#Region "Form Controls Events"
+
+    Private Sub CheckkStartRecording_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckkStartRecording.CheckedChanged
+        Try
+            ' sender is late-bound, so this needs Option Strict Off. A sender without a Checked
+            ' member raises an error at run time, which the Catch below logs.
+            If sender.Checked = True Then
+                grp1.BackColor = Color.Yellow
+                ' The time parts are not zero-padded. For example, 9:05:07 gives "9_5_7", so names
+                ' do not sort by time. Only the date part uses a fixed "dd_MM_yy" format.
+                Me.EditSaveFileName.Text = "Line1(Session_" & Now.Date().ToString("dd_MM_yy") & "@" & Now.Hour().ToString() & "_" & Now.Minute().ToString() & "_" & Now.Second().ToString() & "hrs)"
+                MainForm.StartRecord(0, True)
+            Else
+                grp1.BackColor = Color.Transparent
+                EditSaveFileName.Text = String.Empty
+                ' On untick, the name is cleared before recording stops.
+                MainForm.StartRecord(0, False)
+            End If
+        Catch ex As Exception
+            ' Errors are logged and not rethrown, so the box keeps its new state. If StartRecord
+            ' fails, the highlight and file name already set stay as they are.
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & _
+                             "Error Message : " & ex.ToString & vbCrLf & vbCrLf & _
+                             "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & _
+                             "Description   : " & ex.Message & vbCrLf & vbCrLf & _
+                             "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & _
+                             "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+
+    Private Sub CheckkStartRecording2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckkStartRecording2.CheckedChanged
+        Try
+            If sender.Checked = True Then
+                grp2.BackColor = Color.Yellow
+                EditSaveFileName2.Text = "Line2(Session_" & Now.Date().ToString("dd_MM_yy") & "@" & Now.Hour().ToString() & "_" & Now.Minute().ToString() & "_" & Now.Second().ToString() & "hrs)"
+                MainForm.StartRecord(1, True)
+            Else
+                grp2.BackColor = Color.Transparent
+                EditSaveFileName2.Text = String.Empty
+                MainForm.StartRecord(1, False)
+            End If
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & _
+                             "Error Message : " & ex.ToString & vbCrLf & vbCrLf & _
+                             "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & _
+                             "Description   : " & ex.Message & vbCrLf & vbCrLf & _
+                             "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & _
+                             "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
 
     Private Sub CheckkStartRecording3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckkStartRecording3.CheckedChanged
         Try
@@ -202,5 +255,63 @@ Partial Public Class RecordVoice
 
 
     End Sub
+
+    Private Sub CheckkStartRecording14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckkStartRecording14.CheckedChanged
+        Try
+            ' The sender is read late-bound as Object, which compiles only with Option Strict Off.
+            ' It assumes the sender exposes Checked.
+            If sender.Checked = True Then
+                grp14.BackColor = Color.Yellow
+                ' Hour, minute and second are not zero-padded, and the date uses two-digit parts.
+                ' A session started at 9:05:07 gets "@9_5_7hrs)" after the date. Each part reads
+                ' Now separately rather than from one captured value.
+                EditSaveFileName14.Text = "Line14(Session_" & Now.Date.ToString("dd_MM_yy") & "@" & Now.Hour.ToString() & "_" & Now.Minute.ToString() & "_" & Now.Second.ToString() & "hrs)"
+                MainForm.StartRecord(13, True)
+            Else
+                grp14.BackColor = Color.Transparent
+                EditSaveFileName14.Text = String.Empty
+                ' Unchecking stops recording on the same zero-based line and clears the session
+                ' name. A save that reads this box afterwards gets an empty string.
+                MainForm.StartRecord(13, False)
+            End If
+        Catch ex As Exception
+            ' Logs the full exception, its innermost cause, the message, the throwing method and
+            ' the source. The handler then returns, leaving colour and name as far as they had
+            ' been set.
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+    Private Sub CheckkStartRecording15_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckkStartRecording15.CheckedChanged
+        Try
+            If sender.Checked = True Then
+                grp15.BackColor = Color.Yellow
+                EditSaveFileName15.Text = "Line15(Session_" & Now.Date.ToString("dd_MM_yy") & "@" & Now.Hour.ToString() & "_" & Now.Minute.ToString() & "_" & Now.Second.ToString() & "hrs)"
+                MainForm.StartRecord(14, True)
+            Else
+                grp15.BackColor = Color.Transparent
+                EditSaveFileName15.Text = String.Empty
+                MainForm.StartRecord(14, False)
+            End If
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+    Private Sub CheckkStartRecording16_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckkStartRecording16.CheckedChanged
+        Try
+            If sender.Checked = True Then
+                grp16.BackColor = Color.Yellow
+                EditSaveFileName16.Text = "Line16(Session_" & Now.Date.ToString("dd_MM_yy") & "@" & Now.Hour.ToString() & "_" & Now.Minute.ToString() & "_" & Now.Second.ToString() & "hrs)"
+                MainForm.StartRecord(15, True)
+            Else
+                grp16.BackColor = Color.Transparent
+                EditSaveFileName16.Text = String.Empty
+                MainForm.StartRecord(15, False)
+            End If
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+
+#End Region
 
 End Class

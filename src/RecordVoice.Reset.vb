@@ -1,6 +1,87 @@
 Partial Public Class RecordVoice
     Inherits System.Windows.Forms.Form
 
+    Private Sub BtnResetRecordingBuffer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnResetRecordingBuffer.Click
+        Try
+            MainForm.Reset(0)
+            grp1.BackColor = Color.Transparent
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+    Private Sub BtnResetRecordingBuffer2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnResetRecordingBuffer2.Click
+        Try
+            MainForm.Reset(1)
+            grp2.BackColor = Color.Transparent
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+    Private Sub BtnResetRecordingBuffer3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnResetRecordingBuffer3.Click
+        Try
+            MainForm.Reset(2)
+            grp3.BackColor = Color.Transparent
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+    Private Sub BtnResetRecordingBuffer4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnResetRecordingBuffer4.Click
+        Try
+            MainForm.Reset(3)
+            grp4.BackColor = Color.Transparent
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+    Private Sub BtnResetRecordingBuffer5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnResetRecordingBuffer5.Click
+        Try
+            MainForm.Reset(4)
+            grp5.BackColor = Color.Transparent
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+    Private Sub BtnResetRecordingBuffer6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnResetRecordingBuffer6.Click
+        Try
+            MainForm.Reset(5)
+            grp6.BackColor = Color.Transparent
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+    Private Sub BtnResetRecordingBuffer7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnResetRecordingBuffer7.Click
+        Try
+            MainForm.Reset(6)
+            grp7.BackColor = Color.Transparent
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+    Private Sub BtnResetRecordingBuffer8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnResetRecordingBuffer8.Click
+        Try
+            MainForm.Reset(7)
+            grp8.BackColor = Color.Transparent
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+    Private Sub BtnResetRecordingBuffer9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnResetRecordingBuffer9.Click
+        Try
+            MainForm.Reset(8)
+            grp9.BackColor = Color.Transparent
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+    Private Sub BtnResetRecordingBuffer10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnResetRecordingBuffer10.Click
+        Try
+            MainForm.Reset(9)
+            grp10.BackColor = Color.Transparent
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Buttons 11 to 16 pass 10 to 15 to MainForm.Reset, so each reset index is one less than the
     ''' button number; keep that offset when adding or renumbering lines.
@@ -71,26 +152,5 @@ Partial Public Class RecordVoice
             LoggerTech("Internal Error" + vbCrLf + vbCrLf + "Error Message : " + ex.ToString + vbCrLf + vbCrLf + "Base Exception: " + ex.GetBaseException.ToString + vbCrLf + vbCrLf + "Description   : " + ex.Message + vbCrLf + vbCrLf + "Target Method : " + ex.TargetSite.Name + vbCrLf + vbCrLf + "Source Project: " + ex.Source + vbCrLf)
         End Try
     End Sub
-
-
-    ''' <summary>
-    ''' Queues a finished recording for playback. On any error the row is not added and the failure
-    ''' is only logged.
-    ''' </summary>
-    Private Sub AddRecordingToPlaybackTable(ByVal LineNo As Integer, ByVal RecordingFileName As String)
-        Try
-            Dim DataRow As DataRow
-            DataRow = RecordingsListForPlayback.NewRow
-            ' The index is the row count before the add, so rows get 0, 1, 2 and so on; it matches
-            ' the row position only while rows are appended and never removed.
-            DataRow.Item("RecordingIndex") = RecordingsListForPlayback.Rows.Count()
-            DataRow.Item("LineNo") = LineNo
-            DataRow.Item("RecordingFileName") = RecordingFileName
-            RecordingsListForPlayback.Rows.Add(DataRow)
-        Catch ex As Exception
-            LoggerTech("Internal Error" + vbCrLf + vbCrLf + "Error Message : " + ex.ToString + vbCrLf + vbCrLf + "Base Exception: " + ex.GetBaseException.ToString + vbCrLf + vbCrLf + "Description   : " + ex.Message + vbCrLf + vbCrLf + "Target Method : " + ex.TargetSite.Name + vbCrLf + vbCrLf + "Source Project: " + ex.Source + vbCrLf)
-        End Try
-    End Sub
-
 
 End Class

@@ -5,62 +5,6 @@ Imports System.Data.OleDb
 Partial Public Class RecordVoice
     Inherits System.Windows.Forms.Form
 
-    Private Sub CheckkStartRecording14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckkStartRecording14.CheckedChanged
-        Try
-            ' The sender is read late-bound as Object, which compiles only with Option Strict Off.
-            ' It assumes the sender exposes Checked.
-            If sender.Checked = True Then
-                grp14.BackColor = Color.Yellow
-                ' Hour, minute and second are not zero-padded, and the date uses two-digit parts.
-                ' A session started at 9:05:07 gets "@9_5_7hrs)" after the date. Each part reads
-                ' Now separately rather than from one captured value.
-                EditSaveFileName14.Text = "Line14(Session_" & Now.Date.ToString("dd_MM_yy") & "@" & Now.Hour.ToString() & "_" & Now.Minute.ToString() & "_" & Now.Second.ToString() & "hrs)"
-                MainForm.StartRecord(13, True)
-            Else
-                grp14.BackColor = Color.Transparent
-                EditSaveFileName14.Text = String.Empty
-                ' Unchecking stops recording on the same zero-based line and clears the session
-                ' name. A save that reads this box afterwards gets an empty string.
-                MainForm.StartRecord(13, False)
-            End If
-        Catch ex As Exception
-            ' Logs the full exception, its innermost cause, the message, the throwing method and
-            ' the source. The handler then returns, leaving colour and name as far as they had
-            ' been set.
-            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
-        End Try
-    End Sub
-    Private Sub CheckkStartRecording15_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckkStartRecording15.CheckedChanged
-        Try
-            If sender.Checked = True Then
-                grp15.BackColor = Color.Yellow
-                EditSaveFileName15.Text = "Line15(Session_" & Now.Date.ToString("dd_MM_yy") & "@" & Now.Hour.ToString() & "_" & Now.Minute.ToString() & "_" & Now.Second.ToString() & "hrs)"
-                MainForm.StartRecord(14, True)
-            Else
-                grp15.BackColor = Color.Transparent
-                EditSaveFileName15.Text = String.Empty
-                MainForm.StartRecord(14, False)
-            End If
-        Catch ex As Exception
-            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
-        End Try
-    End Sub
-    Private Sub CheckkStartRecording16_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckkStartRecording16.CheckedChanged
-        Try
-            If sender.Checked = True Then
-                grp16.BackColor = Color.Yellow
-                EditSaveFileName16.Text = "Line16(Session_" & Now.Date.ToString("dd_MM_yy") & "@" & Now.Hour.ToString() & "_" & Now.Minute.ToString() & "_" & Now.Second.ToString() & "hrs)"
-                MainForm.StartRecord(15, True)
-            Else
-                grp16.BackColor = Color.Transparent
-                EditSaveFileName16.Text = String.Empty
-                MainForm.StartRecord(15, False)
-            End If
-        Catch ex As Exception
-            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
-        End Try
-    End Sub
-
 #Region "Save to 'Wave' file buttons code"
     Private Sub BtnSaveToWaveFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSaveToWaveFile.Click
         ' The press is logged before the Try, so it is recorded even when the save throws. An
@@ -162,6 +106,97 @@ Partial Public Class RecordVoice
             Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
         End Try
     End Sub
+    Private Sub BtnSaveToWaveFile8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSaveToWaveFile8.Click
+        Try
+            Dim Result As Boolean = MainForm.SaveRecording(7, EditSaveFileName8.Text)
+            If Result Then grp8.BackColor = Color.Green : AddRecordingToPlaybackTable(7, EditSaveFileName8.Text) Else grp8.BackColor = Color.Red
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+    Private Sub BtnSaveToWaveFile9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSaveToWaveFile9.Click
+        Try
+            Dim Result As Boolean = MainForm.SaveRecording(8, EditSaveFileName9.Text)
+            If Result Then grp9.BackColor = Color.Green : AddRecordingToPlaybackTable(8, EditSaveFileName9.Text) Else grp9.BackColor = Color.Red
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+    Private Sub BtnSaveToWaveFile10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSaveToWaveFile10.Click
+        Try
+            Dim Result As Boolean = MainForm.SaveRecording(9, EditSaveFileName10.Text)
+            If Result Then grp10.BackColor = Color.Green : AddRecordingToPlaybackTable(9, EditSaveFileName10.Text) Else grp10.BackColor = Color.Red
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+    Private Sub BtnSaveToWaveFile11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSaveToWaveFile11.Click
+        Try
+            Dim Result As Boolean = MainForm.SaveRecording(10, EditSaveFileName11.Text)
+            If Result Then grp11.BackColor = Color.Green : AddRecordingToPlaybackTable(10, EditSaveFileName11.Text) Else grp11.BackColor = Color.Red
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+    Private Sub BtnSaveToWaveFile12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSaveToWaveFile12.Click
+        Try
+            Dim Result As Boolean = MainForm.SaveRecording(11, EditSaveFileName12.Text)
+            If Result Then grp12.BackColor = Color.Green : AddRecordingToPlaybackTable(11, EditSaveFileName12.Text) Else grp12.BackColor = Color.Red
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+    Private Sub BtnSaveToWaveFile13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSaveToWaveFile13.Click
+        Try
+            Dim Result As Boolean = MainForm.SaveRecording(12, EditSaveFileName13.Text)
+            If Result Then grp13.BackColor = Color.Green : AddRecordingToPlaybackTable(12, EditSaveFileName13.Text) Else grp13.BackColor = Color.Red
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+    Private Sub BtnSaveToWaveFile14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSaveToWaveFile14.Click
+        Try
+            Dim Result As Boolean = MainForm.SaveRecording(13, EditSaveFileName14.Text)
+            If Result Then grp14.BackColor = Color.Green : AddRecordingToPlaybackTable(13, EditSaveFileName14.Text) Else grp14.BackColor = Color.Red
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+    Private Sub BtnSaveToWaveFile15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSaveToWaveFile15.Click
+        Try
+            Dim Result As Boolean = MainForm.SaveRecording(14, EditSaveFileName15.Text)
+            If Result Then grp15.BackColor = Color.Green : AddRecordingToPlaybackTable(14, EditSaveFileName15.Text) Else grp15.BackColor = Color.Red
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
+    Private Sub BtnSaveToWaveFile16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSaveToWaveFile16.Click
+        Try
+            Dim Result As Boolean = MainForm.SaveRecording(15, EditSaveFileName16.Text)
+            If Result Then grp16.BackColor = Color.Green : AddRecordingToPlaybackTable(15, EditSaveFileName16.Text) Else grp16.BackColor = Color.Red
+        Catch ex As Exception
+            Common.LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)
+        End Try
+    End Sub
 #End Region
+
+    ''' <summary>
+    ''' Queues a finished recording for playback. On any error the row is not added and the failure
+    ''' is only logged.
+    ''' </summary>
+    Private Sub AddRecordingToPlaybackTable(ByVal LineNo As Integer, ByVal RecordingFileName As String)
+        Try
+            Dim DataRow As DataRow
+            DataRow = RecordingsListForPlayback.NewRow
+            ' The index is the row count before the add, so rows get 0, 1, 2 and so on; it matches
+            ' the row position only while rows are appended and never removed.
+            DataRow.Item("RecordingIndex") = RecordingsListForPlayback.Rows.Count()
+            DataRow.Item("LineNo") = LineNo
+            DataRow.Item("RecordingFileName") = RecordingFileName
+            RecordingsListForPlayback.Rows.Add(DataRow)
+        Catch ex As Exception
+            LoggerTech("Internal Error" + vbCrLf + vbCrLf + "Error Message : " + ex.ToString + vbCrLf + vbCrLf + "Base Exception: " + ex.GetBaseException.ToString + vbCrLf + vbCrLf + "Description   : " + ex.Message + vbCrLf + vbCrLf + "Target Method : " + ex.TargetSite.Name + vbCrLf + vbCrLf + "Source Project: " + ex.Source + vbCrLf)
+        End Try
+    End Sub
 
 End Class

@@ -127,6 +127,18 @@ Partial Public Class VoiceTalkMDI
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The toolbar button and Index menu pass the same form Name and Text, so both open the same
+    ''' help pane.
+    ''' </summary>
+    Private Sub HelpToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripButton.Click, HelpMenu.Click
+        Common.LaunchHelp(New helpPane(Me.Name, Me.Text), Me, False)
+    End Sub
+
+    Private Sub IndexToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IndexToolStripMenuItem.Click
+        Common.LaunchHelp(New helpPane(Me.Name, Me.Text), Me, False)
+    End Sub
+
 #End Region
 
 #Region "Sign-in and session"
@@ -445,30 +457,6 @@ Partial Public Class VoiceTalkMDI
 
     Private Sub RoleplaySetupWizardToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RoleplaySetupWizardToolStripMenuItem.Click
         LaunchMDIChild(New TutorialRoleplay, Me, False)
-    End Sub
-
-    Private Sub chkRP1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkRP1.CheckedChanged
-        If sender.Checked = True Then
-            MainForm.Dial(1, "120", MainForm.ListStatusLog)
-        Else
-            MainForm.HangUp(1)
-        End If
-    End Sub
-
-    Private Sub chkRP2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkRP2.CheckedChanged
-        If sender.Checked = True Then
-            MainForm.Dial(2, "121", MainForm.ListStatusLog)
-        Else
-            MainForm.HangUp(2)
-        End If
-    End Sub
-
-    Private Sub chkRP3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkRP3.CheckedChanged
-        If sender.Checked = True Then
-            MainForm.Dial(3, "122", MainForm.ListStatusLog)
-        Else
-            MainForm.HangUp(3)
-        End If
     End Sub
 
 #End Region

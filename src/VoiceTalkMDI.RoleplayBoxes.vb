@@ -7,6 +7,30 @@ Partial Public Class VoiceTalkMDI
     ''' Each box drives one line: ticking dials that line's number and logs to the status list,
     ''' unticking hangs it up. Setting Checked from code fires this too and places or ends a call.
     ''' </summary>
+    Private Sub chkRP1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkRP1.CheckedChanged
+        If sender.Checked = True Then
+            MainForm.Dial(1, "120", MainForm.ListStatusLog)
+        Else
+            MainForm.HangUp(1)
+        End If
+    End Sub
+
+    Private Sub chkRP2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkRP2.CheckedChanged
+        If sender.Checked = True Then
+            MainForm.Dial(2, "121", MainForm.ListStatusLog)
+        Else
+            MainForm.HangUp(2)
+        End If
+    End Sub
+
+    Private Sub chkRP3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkRP3.CheckedChanged
+        If sender.Checked = True Then
+            MainForm.Dial(3, "122", MainForm.ListStatusLog)
+        Else
+            MainForm.HangUp(3)
+        End If
+    End Sub
+
     Private Sub chkRP4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkRP4.CheckedChanged
         If sender.Checked = True Then
             MainForm.Dial(4, "123", MainForm.ListStatusLog)
@@ -29,18 +53,6 @@ Partial Public Class VoiceTalkMDI
         Else
             MainForm.HangUp(6)
         End If
-    End Sub
-
-    ''' <summary>
-    ''' The toolbar button and Index menu pass the same form Name and Text, so both open the same
-    ''' help pane.
-    ''' </summary>
-    Private Sub HelpToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripButton.Click, HelpMenu.Click
-        Common.LaunchHelp(New helpPane(Me.Name, Me.Text), Me, False)
-    End Sub
-
-    Private Sub IndexToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IndexToolStripMenuItem.Click
-        Common.LaunchHelp(New helpPane(Me.Name, Me.Text), Me, False)
     End Sub
 
 End Class

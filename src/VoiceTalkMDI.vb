@@ -1,6 +1,15 @@
+Imports System.Threading
+Imports System.Data.SqlClient
+Imports AxVaxSipUserAgentOCXLib
+Imports System.Data.OleDb
+Imports System.Security.Permissions
+Imports System.Windows.Forms.VisualStyles
+
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class VoiceTalkMDI
     Inherits System.Windows.Forms.Form
+
+#Region " Windows Form Designer generated code "
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
@@ -65,6 +74,8 @@ Partial Public Class VoiceTalkMDI
     Friend WithEvents AdminPanelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RegisterProductToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+
+#End Region
 
     ''' <summary>
     ''' Public flag, False by default and reachable from code outside this form.
