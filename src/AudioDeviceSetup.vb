@@ -12,7 +12,7 @@ Public Class AudioDeviceSetup
     Private Sub CheckEchoCancel_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEchoCancel.CheckedChanged
 
         Try
-            SetEchoNoiceCancellation = sender.Checked
+            SetEchoNoiseCancellation = sender.Checked
         Catch exc As Exception
             LoggerTech("Internal Error" & vbCrLf & vbCrLf & _
             "Error Message : " & exc.ToString() & vbCrLf & vbCrLf & _
@@ -160,7 +160,7 @@ Public Class AudioDeviceSetup
             ' Setting Checked raises CheckedChanged only when the value differs from the designer
             ' default. The handler then writes the same value back to the shared setting, so this
             ' round trip changes nothing.
-            CheckEchoCancel.Checked = SetEchoNoiceCancellation
+            CheckEchoCancel.Checked = SetEchoNoiseCancellation
             CheckAGC.Checked = SetAGC
             CheckMicBoost.Checked = SetMicBoost
             CheckDisturb.Checked = SetDoNotDisturb

@@ -14,9 +14,9 @@ Public Class Common
     Private Shared isLoggedInToSIPServer As Boolean
     Private Shared isSessionOpen As Boolean
     Private Shared intAudioInDevice As Integer
-    Private Shared intAudoiOutDevice As Integer
+    Private Shared intAudioOutDevice As Integer
     Private Shared isAudioDeviceSelected As Boolean
-    Private Shared EchoNoiceCancellation As Boolean
+    Private Shared EchoNoiseCancellation As Boolean
     Private Shared AGC As Boolean
     Private Shared MicBoost As Boolean
     Private Shared DoNotDisturb As Boolean
@@ -35,7 +35,7 @@ Public Class Common
     ''' <summary>
     ''' username of the trainer/user 
     ''' </summary>
-    Private Shared userName, password As String
+    Private Shared userName, userPassword As String
     ''' <summary>
     ''' the variable keeps track of the sip line numbers loaded onto the application
     ''' </summary>
@@ -64,12 +64,12 @@ Public Class Common
         End Set
     End Property
 
-    Public Shared Property SetEchoNoiceCancellation() As Boolean
+    Public Shared Property SetEchoNoiseCancellation() As Boolean
         Get
-            Return EchoNoiceCancellation
+            Return EchoNoiseCancellation
         End Get
         Set(ByVal Value As Boolean)
-            EchoNoiceCancellation = Value
+            EchoNoiseCancellation = Value
         End Set
     End Property
 
@@ -147,10 +147,10 @@ Public Class Common
 
     Public Shared Property AudioOutDevice() As Integer
         Get
-            Return intAudoiOutDevice
+            Return intAudioOutDevice
         End Get
         Set(ByVal Value As Integer)
-            intAudoiOutDevice = Value
+            intAudioOutDevice = Value
         End Set
     End Property
 
@@ -332,18 +332,18 @@ Public Class Common
 
             Return userName
         End Get
-        Set(ByVal Vaue As String)
-            userName = Vaue
+        Set(ByVal Value As String)
+            userName = Value
         End Set
     End Property
 
-    Public Shared Property Passoerd() As String
+    Public Shared Property Password() As String
         Get
 
-            Return password
+            Return userPassword
         End Get
-        Set(ByVal Vaue As String)
-            password = Vaue
+        Set(ByVal Value As String)
+            userPassword = Value
         End Set
     End Property
 
@@ -631,7 +631,7 @@ Public Class Common
             objStreamReader.Close()
             companyLogo = objIniFile.ReadString("VoiceTalk", "CompanyLogo")
             User = objIniFile.ReadString("VoiceTalk", "LoginUserName")
-            Passoerd = objIniFile.ReadString("VoiceTalk", "LoginPassword")
+            Password = objIniFile.ReadString("VoiceTalk", "LoginPassword")
             SIPPW = objIniFile.ReadString("VoiceTalk", "SIPLineRegistrationPassword")
             TotalLines = CInt(objIniFile.ReadString("VoiceTalk", "NoLines"))
             MaxRoleplays = CInt(objIniFile.ReadString("VoiceTalk", "NoMaxRolePlays"))

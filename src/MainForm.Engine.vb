@@ -170,7 +170,7 @@ Partial Public Class MainForm
     End Sub
 
     Public Sub SetCheckEchoCancel()
-        VaxSIPUserAgentOCX.SetEchoNoiseCancellation(SetEchoNoiceCancellation)
+        VaxSIPUserAgentOCX.SetEchoNoiseCancellation(SetEchoNoiseCancellation)
     End Sub
 
     Public Sub setCheckAGC()

@@ -159,7 +159,7 @@ Partial Public Class VoiceTalkMDI
         LoginForm.AcceptButton = btnOK
         LoginForm.CancelButton = btnCancel
         If LoginForm.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
-        If txtUser.Text.Trim() <> "" AndAlso txtUser.Text.Trim().ToLower() = User.Trim().ToLower() AndAlso GetHash(txtPassword.Text.Trim()) = Passoerd.Trim() Then
+        If txtUser.Text.Trim() <> "" AndAlso txtUser.Text.Trim().ToLower() = User.Trim().ToLower() AndAlso GetHash(txtPassword.Text.Trim()) = Password.Trim() Then
             LoggedOn = True
             OptionsMenu.Enabled = True
             OpenMenu.Enabled = True
@@ -249,7 +249,7 @@ Partial Public Class VoiceTalkMDI
         Dim NewPassword As String = InputBox("New password for " & User & ":", Common.productName).Trim()
         If NewPassword = "" Then Exit Sub
         WriteINIFile("LoginPassword", GetHash(NewPassword))
-        Passoerd = GetHash(NewPassword)
+        Password = GetHash(NewPassword)
     End Sub
 
     Private Sub CreateNewUserMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CreateNewUserMenu.Click
@@ -261,7 +261,7 @@ Partial Public Class VoiceTalkMDI
         WriteINIFile("LoginUserName", NewUser)
         WriteINIFile("LoginPassword", GetHash(NewPassword))
         User = NewUser
-        Passoerd = GetHash(NewPassword)
+        Password = GetHash(NewPassword)
         ShowSessionInfo()
     End Sub
 
