@@ -368,10 +368,6 @@ Partial Public Class frmSessionSetup
                    "Parent Face Text  :" & sender.Parent.Text & vbNewLine & _
                    "Parent Name       : " & sender.Parent.Name.ToString & vbNewLine)
 
-
-        ' Holds the Boolean returned by the Dial call for the station that was pressed. It stays
-        ' False if no branch matches.
-        Dim result As Boolean
         Try
             ' At most one branch matches, because each button is compared by reference. A sender
             ' that is not one of the sixteen buttons dials nothing.
@@ -384,7 +380,7 @@ Partial Public Class frmSessionSetup
                 chkUser1.Checked = True
                 ' Station n is dialed at index n - 1 with extension 100 + n. For example, btnCall9
                 ' dials index 8 on "109", and btnCall16 dials index 15 on "116".
-                result = MainForm.Dial(0, "101", ListStatusLog)
+                MainForm.Dial(0, "101", ListStatusLog)
             End If
 
             If sender Is btnCall2 Then
@@ -392,7 +388,7 @@ Partial Public Class frmSessionSetup
                 pbCalling2.BackColor = Color.Yellow
 
                 chkUser2.Checked = True
-                result = MainForm.Dial(1, "102", ListStatusLog)
+                MainForm.Dial(1, "102", ListStatusLog)
             End If
 
             If sender Is btnCall3 Then
@@ -400,7 +396,7 @@ Partial Public Class frmSessionSetup
                 pbCalling3.BackColor = Color.Yellow
 
                 chkUser3.Checked = True
-                result = MainForm.Dial(2, "103", ListStatusLog)
+                MainForm.Dial(2, "103", ListStatusLog)
             End If
 
             If sender Is btnCall4 Then
@@ -408,7 +404,7 @@ Partial Public Class frmSessionSetup
                 pbCalling4.BackColor = Color.Yellow
 
                 chkUser4.Checked = True
-                result = MainForm.Dial(3, "104", ListStatusLog)
+                MainForm.Dial(3, "104", ListStatusLog)
             End If
 
             If sender Is btnCall5 Then
@@ -416,7 +412,7 @@ Partial Public Class frmSessionSetup
                 pbCalling5.BackColor = Color.Yellow
 
                 chkUser5.Checked = True
-                result = MainForm.Dial(4, "105", ListStatusLog)
+                MainForm.Dial(4, "105", ListStatusLog)
             End If
 
             If sender Is btnCall6 Then
@@ -424,7 +420,7 @@ Partial Public Class frmSessionSetup
                 pbCalling6.BackColor = Color.Yellow
 
                 chkUser6.Checked = True
-                result = MainForm.Dial(5, "106", ListStatusLog)
+                MainForm.Dial(5, "106", ListStatusLog)
             End If
 
             If sender Is btnCall7 Then
@@ -432,7 +428,7 @@ Partial Public Class frmSessionSetup
                 pbCalling7.BackColor = Color.Yellow
 
                 chkUser7.Checked = True
-                result = MainForm.Dial(6, "107", ListStatusLog)
+                MainForm.Dial(6, "107", ListStatusLog)
             End If
 
             If sender Is btnCall8 Then
@@ -440,7 +436,7 @@ Partial Public Class frmSessionSetup
                 pbCalling8.BackColor = Color.Yellow
 
                 chkUser8.Checked = True
-                result = MainForm.Dial(7, "108", ListStatusLog)
+                MainForm.Dial(7, "108", ListStatusLog)
             End If
 
             If sender Is btnCall9 Then
@@ -448,7 +444,7 @@ Partial Public Class frmSessionSetup
                 pbCalling9.BackColor = Color.Yellow
 
                 chkUser9.Checked = True
-                result = MainForm.Dial(8, "109", ListStatusLog)
+                MainForm.Dial(8, "109", ListStatusLog)
             End If
 
             If sender Is btnCall10 Then
@@ -456,7 +452,7 @@ Partial Public Class frmSessionSetup
                 pbCalling10.BackColor = Color.Yellow
 
                 chkUser10.Checked = True
-                result = MainForm.Dial(9, "110", ListStatusLog)
+                MainForm.Dial(9, "110", ListStatusLog)
             End If
 
             If sender Is btnCall11 Then
@@ -464,7 +460,7 @@ Partial Public Class frmSessionSetup
                 pbCalling11.BackColor = Color.Yellow
 
                 chkUser11.Checked = True
-                result = MainForm.Dial(10, "111", ListStatusLog)
+                MainForm.Dial(10, "111", ListStatusLog)
             End If
 
             If sender Is btnCall12 Then
@@ -472,7 +468,7 @@ Partial Public Class frmSessionSetup
                 pbCalling12.BackColor = Color.Yellow
 
                 chkUser12.Checked = True
-                result = MainForm.Dial(11, "112", ListStatusLog)
+                MainForm.Dial(11, "112", ListStatusLog)
             End If
 
             If sender Is btnCall13 Then
@@ -480,7 +476,7 @@ Partial Public Class frmSessionSetup
                 pbCalling13.BackColor = Color.Yellow
 
                 chkUser13.Checked = True
-                result = MainForm.Dial(12, "113", ListStatusLog)
+                MainForm.Dial(12, "113", ListStatusLog)
             End If
 
             If sender Is btnCall14 Then
@@ -488,7 +484,7 @@ Partial Public Class frmSessionSetup
                 pbCalling14.BackColor = Color.Yellow
 
                 chkUser14.Checked = True
-                result = MainForm.Dial(13, "114", ListStatusLog)
+                MainForm.Dial(13, "114", ListStatusLog)
             End If
 
             If sender Is btnCall15 Then
@@ -496,7 +492,7 @@ Partial Public Class frmSessionSetup
                 pbCalling15.BackColor = Color.Yellow
 
                 chkUser15.Checked = True
-                result = MainForm.Dial(14, "115", ListStatusLog)
+                MainForm.Dial(14, "115", ListStatusLog)
             End If
 
             If sender Is btnCall16 Then
@@ -504,7 +500,7 @@ Partial Public Class frmSessionSetup
                 pbCalling16.BackColor = Color.Yellow
 
                 chkUser16.Checked = True
-                result = MainForm.Dial(15, "116", ListStatusLog)
+                MainForm.Dial(15, "116", ListStatusLog)
             End If
 
         Catch ex As Exception
@@ -541,8 +537,6 @@ Partial Public Class frmSessionSetup
                               + "Parent Name       : " + sender.Parent.Name.ToString + vbCrLf _
                                )
 
-        Dim bHangUp As Boolean
-
         ' Exceptions are logged and swallowed here, so a failed hang-up never propagates out of
         ' the click handler.
         Try
@@ -556,7 +550,7 @@ Partial Public Class frmSessionSetup
                 pbCalling1.BackColor = Color.Transparent
                 chkUser1.Checked = False
 
-                bHangUp = MainForm.HangUp(0)
+                MainForm.HangUp(0)
             End If
 
             If sender Is btnHP2 Then
@@ -565,7 +559,7 @@ Partial Public Class frmSessionSetup
                 pbCalling2.BackColor = Color.Transparent
                 chkUser2.Checked = False
 
-                bHangUp = MainForm.HangUp(1)
+                MainForm.HangUp(1)
             End If
 
             If sender Is btnHP3 Then
@@ -574,7 +568,7 @@ Partial Public Class frmSessionSetup
                 pbCalling3.BackColor = Color.Transparent
                 chkUser3.Checked = False
 
-                bHangUp = MainForm.HangUp(2)
+                MainForm.HangUp(2)
             End If
 
             If sender Is btnHP4 Then
@@ -583,7 +577,7 @@ Partial Public Class frmSessionSetup
                 pbCalling4.BackColor = Color.Transparent
                 chkUser4.Checked = False
 
-                bHangUp = MainForm.HangUp(3)
+                MainForm.HangUp(3)
             End If
 
             If sender Is btnHP5 Then
@@ -592,7 +586,7 @@ Partial Public Class frmSessionSetup
                 pbCalling5.BackColor = Color.Transparent
                 chkUser5.Checked = False
 
-                bHangUp = MainForm.HangUp(4)
+                MainForm.HangUp(4)
             End If
 
             If sender Is btnHP6 Then
@@ -601,7 +595,7 @@ Partial Public Class frmSessionSetup
                 pbCalling6.BackColor = Color.Transparent
                 chkUser6.Checked = False
 
-                bHangUp = MainForm.HangUp(5)
+                MainForm.HangUp(5)
             End If
 
             If sender Is btnHP7 Then
@@ -610,7 +604,7 @@ Partial Public Class frmSessionSetup
                 pbCalling7.BackColor = Color.Transparent
                 chkUser7.Checked = False
 
-                bHangUp = MainForm.HangUp(6)
+                MainForm.HangUp(6)
             End If
 
             If sender Is btnHP8 Then
@@ -619,7 +613,7 @@ Partial Public Class frmSessionSetup
                 pbCalling8.BackColor = Color.Transparent
                 chkUser8.Checked = False
 
-                bHangUp = MainForm.HangUp(7)
+                MainForm.HangUp(7)
             End If
 
             If sender Is btnHP9 Then
@@ -628,7 +622,7 @@ Partial Public Class frmSessionSetup
                 pbCalling9.BackColor = Color.Transparent
                 chkUser9.Checked = False
 
-                bHangUp = MainForm.HangUp(8)
+                MainForm.HangUp(8)
             End If
 
             If sender Is btnHP10 Then
@@ -637,7 +631,7 @@ Partial Public Class frmSessionSetup
                 pbCalling10.BackColor = Color.Transparent
                 chkUser10.Checked = False
 
-                bHangUp = MainForm.HangUp(9)
+                MainForm.HangUp(9)
             End If
 
             If sender Is btnHP11 Then
@@ -646,7 +640,7 @@ Partial Public Class frmSessionSetup
                 pbCalling11.BackColor = Color.Transparent
                 chkUser11.Checked = False
 
-                bHangUp = MainForm.HangUp(10)
+                MainForm.HangUp(10)
             End If
 
             If sender Is btnHP12 Then
@@ -655,7 +649,7 @@ Partial Public Class frmSessionSetup
                 pbCalling12.BackColor = Color.Transparent
                 chkUser12.Checked = False
 
-                bHangUp = MainForm.HangUp(11)
+                MainForm.HangUp(11)
             End If
 
             If sender Is btnHP13 Then
@@ -664,7 +658,7 @@ Partial Public Class frmSessionSetup
                 pbCalling13.BackColor = Color.Transparent
                 chkUser13.Checked = False
 
-                bHangUp = MainForm.HangUp(12)
+                MainForm.HangUp(12)
             End If
 
             If sender Is btnHP14 Then
@@ -673,7 +667,7 @@ Partial Public Class frmSessionSetup
                 pbCalling14.BackColor = Color.Transparent
                 chkUser14.Checked = False
 
-                bHangUp = MainForm.HangUp(13)
+                MainForm.HangUp(13)
             End If
 
             If sender Is btnHP15 Then
@@ -682,7 +676,7 @@ Partial Public Class frmSessionSetup
                 pbCalling15.BackColor = Color.Transparent
                 chkUser15.Checked = False
 
-                bHangUp = MainForm.HangUp(14)
+                MainForm.HangUp(14)
             End If
 
             If sender Is btnHP16 Then
@@ -691,7 +685,7 @@ Partial Public Class frmSessionSetup
                 pbCalling16.BackColor = Color.Transparent
                 chkUser16.Checked = False
 
-                bHangUp = MainForm.HangUp(15)
+                MainForm.HangUp(15)
             End If
 
 
