@@ -186,14 +186,14 @@ Partial Public Class RecordVoice
     ''' </summary>
     Private Sub AddRecordingToPlaybackTable(ByVal LineNo As Integer, ByVal RecordingFileName As String)
         Try
-            Dim DataRow As DataRow
-            DataRow = RecordingsListForPlayback.NewRow
+            Dim Row As DataRow
+            Row = RecordingsListForPlayback.NewRow
             ' The index is the row count before the add, so rows get 0, 1, 2 and so on; it matches
             ' the row position only while rows are appended and never removed.
-            DataRow.Item("RecordingIndex") = RecordingsListForPlayback.Rows.Count()
-            DataRow.Item("LineNo") = LineNo
-            DataRow.Item("RecordingFileName") = RecordingFileName
-            RecordingsListForPlayback.Rows.Add(DataRow)
+            Row.Item("RecordingIndex") = RecordingsListForPlayback.Rows.Count()
+            Row.Item("LineNo") = LineNo
+            Row.Item("RecordingFileName") = RecordingFileName
+            RecordingsListForPlayback.Rows.Add(Row)
         Catch ex As Exception
             LoggerTech("Internal Error" + vbCrLf + vbCrLf + "Error Message : " + ex.ToString + vbCrLf + vbCrLf + "Base Exception: " + ex.GetBaseException.ToString + vbCrLf + vbCrLf + "Description   : " + ex.Message + vbCrLf + vbCrLf + "Target Method : " + ex.TargetSite.Name + vbCrLf + vbCrLf + "Source Project: " + ex.Source + vbCrLf)
         End Try

@@ -46,11 +46,11 @@ Public Class VTDSP
             Dim lTwoPowered As ArrayList = TwoPowered(Me.maData.Count)
             Dim lIsExactTwoPowered As Boolean = Convert.ToBoolean(lTwoPowered.Item(0))
             Dim liPower As Integer = Convert.ToInt32(lTwoPowered.Item(1))
-            Dim lValueForOrdinarCount As Double = Math.Pow(2, liPower + 1)
+            Dim lValueForOrdinaryCount As Double = Math.Pow(2, liPower + 1)
 
                 lar = New ArrayList
                 If lIsExactTwoPowered = False Then
-                    For lValueCount As Integer = Me.maData.Count To lValueForOrdinarCount - 1
+                    For lValueCount As Integer = Me.maData.Count To lValueForOrdinaryCount - 1
                         Me.maData.Add(0)
                     Next
                 End If

@@ -1,9 +1,9 @@
 Public Class frmCommentsBox
     Private RoleplayNo As Integer
-    Public Sub New(ByVal sRoleplayNo As Integer)
+    Public Sub New(ByVal iRoleplayNo As Integer)
         MyBase.New()
         ' The number is stored before Load runs, since both titles and the file name depend on it.
-        Me.RoleplayNo = sRoleplayNo
+        Me.RoleplayNo = iRoleplayNo
         InitializeComponent()
     End Sub
     Private Sub frmCommentsBox_Load(sender As Object, e As EventArgs) Handles MyBase.Load

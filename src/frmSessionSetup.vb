@@ -158,7 +158,7 @@ Partial Public Class frmSessionSetup
 
     Private Function LoginToSIP() As Boolean
         Dim strLoginName As String
-        Dim strLocaIP As String
+        Dim strLocalIP As String
         Dim bRet As Boolean
 
         Try
@@ -199,9 +199,9 @@ Partial Public Class frmSessionSetup
                 strLoginName = EditDisplayName.Text _
                 + " <sip:" + EditLoginId.Text + "@localhost>"
             End If
-            strLocaIP = MainForm.VaxSIPUserAgentOCX.GetMyIP
+            strLocalIP = MainForm.VaxSIPUserAgentOCX.GetMyIP
             ' Lines are opened only after initialisation succeeds, both using the same local IP.
-            bRet = MainForm.InitVaxVoIPObject(strLocaIP, _
+            bRet = MainForm.InitVaxVoIPObject(strLocalIP, _
                             strLoginName, _
                             EditOutBoundProxy.Text, _
                             EditSIPProxy.Text, _
@@ -214,7 +214,7 @@ Partial Public Class frmSessionSetup
 
             ' A failed open or registration uninitialises the user agent again, so the next sign-in
             ' starts afresh.
-            bRet = MainForm.OpenLines(strLocaIP, Int(TotalLines))
+            bRet = MainForm.OpenLines(strLocalIP, Int(TotalLines))
             If bRet = False Then
                 MainForm.VaxSIPUserAgentOCX.UnInitialize()
                 Exit Function
