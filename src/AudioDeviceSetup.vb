@@ -213,17 +213,12 @@ Public Class AudioDeviceSetup
     Private Sub SaveAudioSettings()
 
         Try
-            Dim in_device, out_device As Integer
-
             ' This is set before anything else, so it stays True even if a later step throws.
             AudioDeviceSelected = True
 
             ' SelectedIndex is -1 when nothing is selected, and -1 is stored as is.
-            in_device = ListAudioIn.SelectedIndex
-            out_device = ListAudioOut.SelectedIndex
-
-            AudioInDevice = in_device
-            AudioOutDevice = out_device
+            AudioInDevice = ListAudioIn.SelectedIndex
+            AudioOutDevice = ListAudioOut.SelectedIndex
 
             ' These calls run in sequence inside one Try. If one throws, the rest are skipped, but
             ' the device indexes above are already stored.

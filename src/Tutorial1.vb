@@ -168,9 +168,7 @@ Public Class Tutorial1
         Me.Visible = False
 
         'Launch the Session Setup Roleplay Wizard.
-        Dim frmTempTutorialRoleplay As Form
-        frmTempTutorialRoleplay = New TutorialRoleplay
-        LaunchMDIChild(frmTempTutorialRoleplay, VoiceTalkMDI, False)
+        LaunchMDIChild(New TutorialRoleplay, VoiceTalkMDI, False)
 
         Me.Close()
     End Sub

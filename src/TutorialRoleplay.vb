@@ -153,9 +153,8 @@ Public Class TutorialRoleplay
     Private Sub StartRoleplaySessions(ByVal sender As Object)
 
         'for roleplay count no open roleplay windows accordingly
-        Dim xx As Integer = 0
         ' One window a roleplay: NoRoleplay = 2 opens two windows.
-        For LoopCount = xx To NoRoleplay - 1
+        For LoopCount = 0 To NoRoleplay - 1
             setRoleplayWindowX = 5
             ' Windows stack down with a 3 pixel gap. With a height of 100 they sit at Y = 10, 113
             ' and 216.

@@ -14,14 +14,12 @@ Public Class frmCommentsBox
     Private Sub Load_Comments()
         Dim instream As System.IO.FileStream
         Dim reader As System.IO.StreamReader
-        Dim outText As String
         If System.IO.File.Exists(Common.ProjectFolder & "\" & Common.ProjectName & "_Roleplay" & Me.RoleplayNo.ToString & "_Comments.txt") = True Then
             instream = New System.IO.FileStream(Common.ProjectFolder & "\" & Common.ProjectName & "_Roleplay" & Me.RoleplayNo.ToString & "_Comments.txt", System.IO.FileMode.Open, System.IO.FileAccess.Read)
             reader = New System.IO.StreamReader(instream)
-            outText = reader.ReadToEnd
-            reader.Close()
             ' MaxLength limits only typing, so a longer saved file still loads in full.
-            txtComments.Text = outText
+            txtComments.Text = reader.ReadToEnd
+            reader.Close()
         Else
             txtComments.Text = String.Empty
         End If
@@ -29,13 +27,11 @@ Public Class frmCommentsBox
     Private Sub Save_Comments()
         Dim outstream As System.IO.FileStream
         Dim writer As System.IO.StreamWriter
-        Dim content As String
         ' FileMode.Create replaces any existing notes file, so an empty box saves an empty file.
         ' This file name must match the one Load_Comments reads.
         outstream = New System.IO.FileStream(Common.ProjectFolder & "\" & Common.ProjectName & "_Roleplay" & Me.RoleplayNo.ToString & "_Comments.txt", System.IO.FileMode.Create, System.IO.FileAccess.Write)
         writer = New System.IO.StreamWriter(outstream)
-        content = Me.txtComments.Text
-        writer.Write(content)
+        writer.Write(Me.txtComments.Text)
         writer.Flush()
         writer.Close()
     End Sub
