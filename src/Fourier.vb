@@ -187,8 +187,7 @@ Public Class Fourier
 
         While (n > mmax)
             istep = 2 * mmax
-            ' The constant is 2*pi.
-            theta = isign * (6.28318530717959 / (mmax))
+            theta = isign * (2 * Math.PI / (mmax))
             wtemp = Math.Sin(0.5 * theta)
             wpr = (-2.0 * wtemp * wtemp)
             wpi = Math.Sin(theta)

@@ -369,7 +369,7 @@ Partial Public Class frmRoleplaySetup
                 ' With SND_LOOP and SND_ASYNC the ring keeps repeating in the background until
                 ' another PlaySound call stops it. The file name is relative, so it is resolved
                 ' against the process's current directory.
-                PlaySound("ring.wav", 0, 131083) 'SND_FILENAME Or SND_ASYNC Or SND_NODEFAULT Or SND_LOOP
+                PlaySound("ring.wav", 0, SND_FILENAME Or SND_ASYNC Or SND_NODEFAULT Or SND_LOOP)
             End If
         Catch ex As Exception
             LoggerTech("Internal Error" & vbCrLf & vbCrLf & "Error Message : " & ex.ToString & vbCrLf & vbCrLf & "Base Exception: " & ex.GetBaseException().ToString & vbCrLf & vbCrLf & "Description   : " & ex.Message & vbCrLf & vbCrLf & "Target Method : " & ex.TargetSite.Name & vbCrLf & vbCrLf & "Source Project: " & ex.Source & vbCrLf)

@@ -95,7 +95,7 @@ Public Class frmTalkVoiceAnalysisServer
         miXOrigin = miHMargin
         ' "/" is floating division, and the result is rounded when stored in an Integer. For
         ' example, Height 120 gives 120 / 2 - 10 = 50.
-        miYOrigin = ((Height) / 2) - 10
+        miYOrigin = ((Height) / 2) - miVMargin
         ' With miHMargin at 0, one pixel column is used per visible sample across the full form
         ' Width, border included.
         miXMax = Width - miHMargin * 2
